@@ -15,7 +15,7 @@ Partial Public Class CTLogin
     ''' Btn_Login.Text is reassigned, so it acts on the broker chosen before this click. Moving
     ''' these three calls below the Select Case would clean up the newly chosen broker instead.
     ''' </summary>
-    Private Sub Btn_Yuanta_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Yuanta_Click(sender As Object, e As EventArgs) Handles Btn_Yuanta.Click, Btn_SinoPac.Click, Btn_Huannan.Click, Btn_Capital.Click, Btn_Concord.Click, Btn_KGI.Click, Btn_PFCF.Click
         Dim Btn = CType(sender, Guna.UI2.WinForms.Guna2ImageButton)
         ' While the login panel is shown the broker cannot be switched, and no files are deleted
         ' or moved.
@@ -53,6 +53,69 @@ Partial Public Class CTLogin
         SetLagOnly()
         ' For example, choosing Btn_Capital gives "安裝群益API".
         Lab_SetupAPI.Text = "安裝" & Btn_Login.Text & "API"
+    End Sub
+    ''' <summary>
+    ''' Puts the broker kept from the last run on the login button and the install page.
+    ''' </summary>
+    Private Sub CTLogin_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Btn_Login.Text = My.Settings.Broker_Name
+        Lab_SetupAPI.Text = "安裝" & Btn_Login.Text & "API"
+        SetPFCFOnly()
+        SetLagOnly()
+    End Sub
+    ''' <summary>
+    ''' Closes the window of the named broker's API module, if one is open.
+    ''' </summary>
+    Public Sub SetDelFROM(sBorkerName As String)
+        Dim FormName As String = ""
+        Select Case sBorkerName
+            Case "元大" : FormName = "API_Yuanta"
+            Case "永豐" : FormName = "API_SinoPac"
+            Case "華南" : FormName = "API_Huanan"
+            Case "群益" : FormName = "API_Capital"
+            Case "康和" : FormName = "API_Concord"
+            Case "凱基" : FormName = "API_KGI"
+            Case "統一" : FormName = "API_PFCF"
+        End Select
+        Dim F As Form = Application.OpenForms(FormName)
+        If F IsNot Nothing Then F.Close()
+    End Sub
+    ''' <summary>
+    ''' Deletes the .txt logs in the named folder under Dir ("" is Dir itself).
+    ''' </summary>
+    Public Sub SetDel_Txt(sFolder As String)
+        If My.Computer.FileSystem.DirectoryExists(Dir & sFolder) = False Then Exit Sub
+        For Each F In My.Computer.FileSystem.GetFiles(Dir & sFolder, FileIO.SearchOption.SearchTopLevelOnly, "*.txt")
+            My.Computer.FileSystem.DeleteFile(F)
+        Next
+    End Sub
+    ''' <summary>
+    ''' Deletes every file in the named folder under Dir.
+    ''' </summary>
+    Public Sub SetDel_File(sFolder As String)
+        If My.Computer.FileSystem.DirectoryExists(Dir & sFolder) = False Then Exit Sub
+        For Each F In My.Computer.FileSystem.GetFiles(Dir & sFolder)
+            My.Computer.FileSystem.DeleteFile(F)
+        Next
+    End Sub
+    ''' <summary>
+    ''' Keeps the chosen broker for the next run.
+    ''' </summary>
+    Public Sub SetChangeBroker(sBorkerName As String)
+        My.Settings.Broker_Name = sBorkerName
+        My.Settings.Save()
+    End Sub
+    ''' <summary>
+    ''' Auto sign-in is offered for every broker but 統一.
+    ''' </summary>
+    Public Sub SetPFCFOnly()
+        Btn_AutoLogin.Visible = Btn_Login.Text <> "統一"
+    End Sub
+    ''' <summary>
+    ''' The 群益 notice label shows only while 群益 is chosen.
+    ''' </summary>
+    Public Sub SetLagOnly()
+        Lab_CapitalNotice.Visible = Btn_Login.Text = "群益"
     End Sub
     ''' <summary>
     ''' Only 元大, 康和, 群益 and 凱基 have log cleanup. Any other name, including 華南, 永豐 and 統一, does

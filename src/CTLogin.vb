@@ -13,14 +13,6 @@ Partial Public Class CTLogin
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Declared against the ANSI entry point, so both paths are converted to the system code page
-    ''' before the call.
-    ''' </summary>
-    Public Declare Function MoveFile Lib "kernel32" Alias "MoveFileA" (
-    ByVal lpExistingFileName As String,
-    ByVal lpNewFileName As String) As Long
-
-    ''' <summary>
     ''' Stays Nothing until a connection is created, so callers must check it before use.
     ''' </summary>
     Dim websocket As WebSocket4Net.WebSocket = Nothing
