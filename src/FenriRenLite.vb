@@ -40,34 +40,34 @@ Partial Class FenriRen
         vScrollHelper_SignalSetup.UpdateScrollBar()
     End Sub
 
-    Private Sub DataGridView_Group_Signal_Resize(sender As Object, e As EventArgs)
+    Private Sub DataGridView_Group_Signal_Resize(sender As Object, e As EventArgs) Handles DataGridView_Group_Signal.Resize
         If vScrollHelper_Signal_List IsNot Nothing Then vScrollHelper_Signal_List.UpdateScrollBar()
         If hScrollHelper_Signal_List IsNot Nothing Then hScrollHelper_Signal_List.UpdateScrollBar()
     End Sub
 
-    Private Sub FlowLayoutPanel_Account_List_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Account_List_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Account_List.Resize
         If vScrollHelper_Account_List IsNot Nothing Then vScrollHelper_Account_List.UpdateScrollBar()
     End Sub
 
-    Private Sub DataGridView_Account_OP_Resize(sender As Object, e As EventArgs)
+    Private Sub DataGridView_Account_OP_Resize(sender As Object, e As EventArgs) Handles DataGridView_Account_OP.Resize
         If vScrollHelper_Account_OPList IsNot Nothing Then vScrollHelper_Account_OPList.UpdateScrollBar()
         If hScrollHelper_Account_OPList IsNot Nothing Then hScrollHelper_Account_OPList.UpdateScrollBar()
     End Sub
 
-    Private Sub DataGridView_Account_API_Resize(sender As Object, e As EventArgs)
+    Private Sub DataGridView_Account_API_Resize(sender As Object, e As EventArgs) Handles DataGridView_Account_API.Resize
         If vScrollHelper_Account_API IsNot Nothing Then vScrollHelper_Account_API.UpdateScrollBar()
     End Sub
 
-    Private Sub PnAccount_Resize(sender As Object, e As EventArgs)
+    Private Sub PnAccount_Resize(sender As Object, e As EventArgs) Handles PnAccount.Resize
         If vScrollHelper_Account_List IsNot Nothing Then vScrollHelper_Account_List.UpdateScrollBar()
         If vScrollHelper_Account_API IsNot Nothing Then vScrollHelper_Account_API.UpdateScrollBar()
     End Sub
 
-    Private Sub FlowLayoutPanel_Signal_Chart_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Signal_Chart_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Signal_Chart.Resize
         If vScrollHelper_Signal_Chart IsNot Nothing Then vScrollHelper_Signal_Chart.UpdateScrollBar()
     End Sub
 
-    Private Sub DataGridView_STList_Resize(sender As Object, e As EventArgs)
+    Private Sub DataGridView_STList_Resize(sender As Object, e As EventArgs) Handles DataGridView_STList.Resize
         If vScrollHelper_Strategy_List IsNot Nothing Then vScrollHelper_Strategy_List.UpdateScrollBar()
     End Sub
 
@@ -75,11 +75,11 @@ Partial Class FenriRen
         If vScrollHelper_AccReport IsNot Nothing Then vScrollHelper_AccReport.UpdateScrollBar()
     End Sub
 
-    Private Sub DataGridView_Log_Resize(sender As Object, e As EventArgs)
+    Private Sub DataGridView_Log_Resize(sender As Object, e As EventArgs) Handles DataGridView_Log.Resize
         If vScrollHelper_Log IsNot Nothing Then vScrollHelper_Log.UpdateScrollBar()
     End Sub
 
-    Private Sub FlowLayoutPanel_Setup_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Setup_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Setup.Resize
         If vScrollHelper_Setup IsNot Nothing Then vScrollHelper_Setup.UpdateScrollBar()
     End Sub
 
@@ -331,7 +331,7 @@ Partial Class FenriRen
         End Try
     End Sub
 
-    Private Sub Timer_ClearMemory_Tick(sender As Object, e As EventArgs)
+    Private Sub Timer_ClearMemory_Tick(sender As Object, e As EventArgs) Handles Timer_ClearMemory.Tick
         If Timer_ClearMemory.Interval <> 60000 Then Timer_ClearMemory.Interval = 60000
         ClearMemory()
         If Me.Visible = True Then GetDueday()

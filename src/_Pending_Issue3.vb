@@ -3,18 +3,18 @@ Partial Public Class CTLogin
     Public Function GetCTHostConnectStatus() As Boolean
         Throw New NotImplementedException()
     End Function
-End Class
-Partial Public Class FenriRen
-    Public Sub Log_Add(Kind As String, Msg As String, Optional Show As Boolean = False, Optional Save As Boolean = False)
+    Public Sub SetLoginReturn(Msg As String)
         Throw New NotImplementedException()
     End Sub
+    Public Sub SetProblemUpload(Msg As String)
+        Throw New NotImplementedException()
+    End Sub
+End Class
+Partial Public Class FenriRen
     Public Sub GetDueday()
         Throw New NotImplementedException()
     End Sub
     Public Sub GetSignalDueday()
-        Throw New NotImplementedException()
-    End Sub
-    Public Sub Log_Save_OverToday()
         Throw New NotImplementedException()
     End Sub
     Public Sub SetAutoBackup()

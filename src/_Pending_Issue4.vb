@@ -1,12 +1,4 @@
 ' TEMPORARY scaffold (issue 4): each member here is replaced by its real code, then this file is deleted.
-Partial Public Class CTLogin
-    Public Sub SetLoginReturn(Msg As String)
-        Throw New NotImplementedException()
-    End Sub
-    Public Sub SetProblemUpload(Msg As String)
-        Throw New NotImplementedException()
-    End Sub
-End Class
 Partial Public Class FenriRen
     Public Sub SetExit()
         Throw New NotImplementedException()

@@ -1,0 +1,139 @@
+Partial Public Class FenriRen
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' 主畫面啟動：檔名、資料表、計時器
+    ''' </summary>
+    Private Sub FenriRen_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Dir = Application.StartupPath & "\"
+        TodayDate = Today
+        TextXML_UserConfig = "UserConfig"
+        TextXML_Acc_List = "UserAcc_List"
+        TextXML_Group_Signal = "UserGroup_Signal"
+        GetCreatFile(Application.StartupPath & "/DB")
+        CreateLogTable()
+        CreateSystemConfig()
+        CreateOrderNoTable()
+        CreateAccListTable()
+        CreateGroupSignalTable()
+        Timer_ClearMemory.Start()
+    End Sub
+
+    Private Sub FenriRen_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        SetScrollBar()
+        ShownStatus = True
+        CreateClientConnect()
+        GetAPObject()
+    End Sub
+
+    Public Sub CreateLogTable()
+        dt_Log = New DataTable("Log")
+        With dt_Log.Columns
+            .Add("日期", Type.GetType("System.String"))
+            .Add("時間", Type.GetType("System.String"))
+            .Add("類別", Type.GetType("System.String"))
+            .Add("訊息", Type.GetType("System.String"))
+        End With
+        dt_Log2 = dt_Log.Clone()
+        BindingSource_Log.DataSource = dt_Log
+    End Sub
+
+    ''' <summary>
+    ''' 庫存列表，主鍵為代碼
+    ''' </summary>
+    Public Sub CreateAccListTable()
+        Try
+            dt_Acc_List = New DataTable("Acc_List")
+            With dt_Acc_List.Columns
+                .Add("代碼", Type.GetType("System.String"))
+                .Add("商品", Type.GetType("System.String"))
+                .Add("訊號", Type.GetType("System.Int32"))
+                .Add("庫存", Type.GetType("System.Int32"))
+                .Add("均價", Type.GetType("System.Double"))
+                .Add("狀態", Type.GetType("System.Boolean"))
+                .Add("時間", Type.GetType("System.String"))
+            End With
+            dt_Acc_List.PrimaryKey = {dt_Acc_List.Columns("代碼")}
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "/DB/" & TextXML_Acc_List) Then dt_Acc_List.ReadXml(Application.StartupPath & "/DB/" & TextXML_Acc_List)
+            BindingSource_Acc_List.DataSource = dt_Acc_List
+        Catch ex As Exception
+            Log_Add("異常", "初始化庫存列表元件，" & ex.Message, True, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 群組訊號列表，主鍵為群組
+    ''' </summary>
+    Public Sub CreateGroupSignalTable()
+        Try
+            dt_Group_Signal = New DataTable("Group_Signal")
+            With dt_Group_Signal.Columns
+                For Each sName In {"No.", "紀錄日期", "群組", "代碼", "模組", "商品", "報價", "Max", "Qty", "槓桿", "比例值", "比例", "多單調控", "空單調控", "調控比例", "權重值", "動態權重", "訊號"}
+                    .Add(sName, Type.GetType("System.String"))
+                Next
+                .Add("權重Check", Type.GetType("System.Boolean"))
+                .Add("模擬Check", Type.GetType("System.Boolean"))
+                For Each sName In {"權重Img", "模擬Img", "狀態Img", "清單Img", "設定Img"}
+                    .Add(sName, Type.GetType("System.Byte[]"))
+                Next
+            End With
+            dt_Group_Signal.PrimaryKey = {dt_Group_Signal.Columns("群組")}
+            If My.Computer.FileSystem.FileExists(Application.StartupPath & "/DB/" & TextXML_Group_Signal) Then dt_Group_Signal.ReadXml(Application.StartupPath & "/DB/" & TextXML_Group_Signal)
+            BindingSource_Group_Signal.DataSource = dt_Group_Signal
+        Catch ex As Exception
+            Log_Add("異常", "初始化群組訊號元件，" & ex.Message, True, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 寫入日誌；ShowLog=True 顯示於日誌頁，False 只記錄；SaveLog=True 立即存檔
+    ''' </summary>
+    Public Sub Log_Add(sKind As String, sMsg As String, ShowLog As Boolean, SaveLog As Boolean)
+        If InvokeRequired Then
+            BeginInvoke(New Action(Of String, String, Boolean, Boolean)(AddressOf Log_Add), sKind, sMsg, ShowLog, SaveLog)
+            Exit Sub
+        End If
+        Dim DR As DataRow = If(ShowLog, dt_Log, dt_Log2).NewRow
+        DR("日期") = Now.ToString("yyyy/MM/dd")
+        DR("時間") = Now.ToString("HH:mm:ss")
+        DR("類別") = sKind
+        DR("訊息") = sMsg
+        DR.Table.Rows.Add(DR)
+        If SaveLog Then Log_Save(TodayDate)
+    End Sub
+
+    ''' <summary>
+    ''' 日誌存於 Log\yyyyMMdd.txt
+    ''' </summary>
+    Public Sub Log_Save(sDate As Date)
+        Try
+            GetCreatFile(Application.StartupPath & "/Log")
+            Dim Lines = dt_Log.Select("", "時間").Concat(dt_Log2.Select("", "時間")).Select(Function(DR) CStr(DR("日期") & " " & DR("時間") & " 【" & DR("類別") & "】" & DR("訊息")))
+            IO.File.WriteAllLines(Application.StartupPath & "/Log/" & sDate.ToString("yyyyMMdd") & ".txt", Lines)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 跨日時保存前一日日誌並清空
+    ''' </summary>
+    Public Sub Log_Save_OverToday()
+        If TodayDate = Today Then Exit Sub
+        Log_Save(TodayDate)
+        dt_Log.Clear()
+        dt_Log2.Clear()
+        TodayDate = Today
+    End Sub
+
+    Private Sub Btn_HomePage_Click(sender As Object, e As EventArgs) Handles Btn_HomePage.Click
+        TabControl_Home.SelectedTab = 首頁
+    End Sub
+
+    Private Sub Btn_LogPage_Click(sender As Object, e As EventArgs) Handles Btn_LogPage.Click
+        TabControl_Home.SelectedTab = 日誌
+    End Sub
+
+    Private Sub Btn_SetupPage_Click(sender As Object, e As EventArgs) Handles Btn_SetupPage.Click
+        TabControl_Home.SelectedTab = 設定
+    End Sub
+End Class
