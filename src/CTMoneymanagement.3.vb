@@ -57,13 +57,13 @@ Partial Public Class CTMoneymanagement
     End Sub
     '##########################################智能停損##########################################
     ''' <summary>目標點數</summary>
-    Private Sub TB_Loss_Target_TWD_TextChanged(sender As Object, e As EventArgs) '移動資產回跳'
+    Private Sub TB_Loss_Target_TWD_TextChanged(sender As Object, e As EventArgs) Handles TB_Loss_Target_TWD.TextChanged '移動資產回跳'
         ' Edits are ignored until ActionGo is set.
         If ActionGo = False Then Return
         Dim TB As Guna.UI2.WinForms.Guna2TextBox = sender
         SumActionLossMoney_TWD()
     End Sub
-    Private Sub TB_Loss_Target_USD_TextChanged(sender As Object, e As EventArgs) '移動資產回跳'
+    Private Sub TB_Loss_Target_USD_TextChanged(sender As Object, e As EventArgs) Handles TB_Loss_Target_USD.TextChanged '移動資產回跳'
         If ActionGo = False Then Return
         Dim TB As Guna.UI2.WinForms.Guna2TextBox = sender
         SumActionLossMoney_USD()
@@ -93,7 +93,7 @@ Partial Public Class CTMoneymanagement
             SetErrorShow("LossTWD", ex.Message, True)
             Lab_Loss_TargetMoney_TWD.Visible = False
         End Try
-        SumActionLossMoney_TWD = SumActionWinMoney_TWD() '目標金額為負'
+        SumActionLossMoney_TWD = SumActionLossMoney_TWD '目標金額為負'
     End Function
     Public Function SumActionLossMoney_USD() As Integer  '目標金額'
         Try

@@ -8,7 +8,10 @@ Imports System.Threading.Thread
 Partial Public Class CTMoneymanagement
     Inherits System.Windows.Forms.Form
 
-    Private Sub TB_WinStart_HH_TWD_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub TB_WinStart_HH_TWD_KeyUp(sender As Object, e As KeyEventArgs) Handles TB_Win_Start_HH_TWD.KeyUp, TB_Win_Start_MM_TWD.KeyUp, TB_Win_Stop_HH_TWD.KeyUp, TB_Win_Stop_MM_TWD.KeyUp,
+            TB_Win_Start_HH_USD.KeyUp, TB_Win_Start_MM_USD.KeyUp, TB_Win_Stop_HH_USD.KeyUp, TB_Win_Stop_MM_USD.KeyUp,
+            TB_Loss_Start_HH_TWD.KeyUp, TB_Loss_Start_MM_TWD.KeyUp, TB_Loss_Stop_HH_TWD.KeyUp, TB_Loss_Stop_MM_TWD.KeyUp,
+            TB_Loss_Start_HH_USD.KeyUp, TB_Loss_Start_MM_USD.KeyUp, TB_Loss_Stop_HH_USD.KeyUp, TB_Loss_Stop_MM_USD.KeyUp
         Try
             Dim Tb As Guna.UI2.WinForms.Guna2TextBox = sender
             ' Needs a name with at least five underscore-separated parts; segments 1 and 4 form
@@ -42,7 +45,10 @@ Partial Public Class CTMoneymanagement
             FenriRen.Log_Add("異常", "時間欄位限制-" + ex.Message, True, True)
         End Try
     End Sub
-    Private Sub TB_WinStart_HH_TWD_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TB_WinStart_HH_TWD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TB_Win_Start_HH_TWD.KeyPress, TB_Win_Start_MM_TWD.KeyPress, TB_Win_Stop_HH_TWD.KeyPress, TB_Win_Stop_MM_TWD.KeyPress,
+            TB_Win_Start_HH_USD.KeyPress, TB_Win_Start_MM_USD.KeyPress, TB_Win_Stop_HH_USD.KeyPress, TB_Win_Stop_MM_USD.KeyPress,
+            TB_Loss_Start_HH_TWD.KeyPress, TB_Loss_Start_MM_TWD.KeyPress, TB_Loss_Stop_HH_TWD.KeyPress, TB_Loss_Stop_MM_TWD.KeyPress,
+            TB_Loss_Start_HH_USD.KeyPress, TB_Loss_Start_MM_USD.KeyPress, TB_Loss_Stop_HH_USD.KeyPress, TB_Loss_Stop_MM_USD.KeyPress
         Dim Tb As Guna.UI2.WinForms.Guna2TextBox = sender
         Dim PropertiesName As String = Tb.Name.Split("_")(1) + Tb.Name.Split("_")(4)
         ' While this field shows an error, every key is swallowed, Backspace included.
@@ -53,7 +59,7 @@ Partial Public Class CTMoneymanagement
             e.Handled = Not (Char.IsDigit(e.KeyChar) Or e.KeyChar = ControlChars.Back)
         End If
     End Sub
-    Private Sub TB_WinTarget_TWD_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub TB_WinTarget_TWD_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TB_Win_Target_TWD.KeyPress, TB_Win_Target_USD.KeyPress, TB_Loss_Target_TWD.KeyPress, TB_Loss_Target_USD.KeyPress
         Dim Tb As Guna.UI2.WinForms.Guna2TextBox = sender
         Dim PropertiesName As String = Tb.Name.Split("_")(1) + Tb.Name.Split("_")(3)
         If SetErrorShow2(PropertiesName) Then '錯誤中阻擋輸入
@@ -71,11 +77,11 @@ Partial Public Class CTMoneymanagement
     Public Function GetNullChange(ByVal value As String) As Double
         Return If(value = "", 0, Convert.ToDouble(value))
     End Function
-    Private Sub CTMoneymanagement_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub CTMoneymanagement_MouseDown(sender As Object, e As MouseEventArgs) Handles Me.MouseDown
         FenriRen.BringToFront()
     End Sub
 
-    Private Sub CTMoneymanagement_Move(sender As Object, e As EventArgs)
+    Private Sub CTMoneymanagement_Move(sender As Object, e As EventArgs) Handles Me.Move
         If Not ActionGo Then Exit Sub
         If Not MoveStatus Then Exit Sub
         ' Shifts the overlay left by the menu width plus 6 and up by the header height plus 3.
