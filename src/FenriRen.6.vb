@@ -136,4 +136,87 @@ Partial Public Class FenriRen
     Private Sub Btn_SetupPage_Click(sender As Object, e As EventArgs) Handles Btn_SetupPage.Click
         TabControl_Home.SelectedTab = 設定
     End Sub
+
+    Private Dueday As Date
+
+    ''' <summary>
+    ''' Adviser連線狀態顯示
+    ''' </summary>
+    Private Sub SetStrategyConnectStatus(sStatus As Boolean)
+        Btn_Strategy_Connect.Checked = sStatus
+        Btn_Strategy_Connect.Text = If(sStatus, "連線", "斷線")
+        ShowBtn_Strategy_Connect.Visible = Not sStatus
+    End Sub
+
+    Private Sub Websocket_Opened(sender As Object, e As EventArgs)
+        BeginInvoke(New Action(Of Boolean)(AddressOf SetStrategyConnectStatus), True)
+        SetReturn_Str("下單機連線Adviser")
+    End Sub
+
+    Private Sub Websocket_Closed(sender As Object, e As EventArgs)
+        ClientStatus = False
+        BeginInvoke(New Action(Of Boolean)(AddressOf SetStrategyConnectStatus), False)
+    End Sub
+
+    Private Sub Websocket_Error(sender As Object, e As SuperSocket.ClientEngine.ErrorEventArgs)
+        Log_Add("異常", "Adviser連線，" & e.Exception.Message, True, True)
+    End Sub
+
+    Private Sub Websocket_MessageReceived(sender As Object, e As WebSocket4Net.MessageReceivedEventArgs)
+        BeginInvoke(New Action(Of String)(AddressOf SetAdviserMessage), e.Message)
+    End Sub
+
+    Private Sub Websocket_DataReceived(sender As Object, e As WebSocket4Net.DataReceivedEventArgs)
+        BeginInvoke(New Action(Of String)(AddressOf SetAdviserMessage), System.Text.Encoding.UTF8.GetString(e.Data))
+    End Sub
+
+    ''' <summary>
+    ''' Adviser訊息處理
+    ''' </summary>
+    Public Sub SetAdviserMessage(sMsg As String)
+        Try
+            Dim Msg = Newtonsoft.Json.Linq.JObject.Parse(sMsg)
+            Select Case Msg.Value(Of String)("Type")
+                Case "到期日"
+                    If Msg.Value(Of String)("到期日") <> "" Then Dueday = CDate(Msg.Value(Of String)("到期日"))
+                    GetDueday()
+                Case Else
+                    Log_Add("系統", "Adviser訊息，" & sMsg, False, False)
+            End Select
+        Catch ex As Exception
+            Log_Add("異常", "Adviser訊息，" & ex.Message, True, True)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 回傳字串給Adviser
+    ''' </summary>
+    Public Sub SetReturn_Str(sMsg As String)
+        If websocket IsNot Nothing AndAlso websocket.State = WebSocket4Net.WebSocketState.Open Then websocket.Send(sMsg)
+    End Sub
+
+    ''' <summary>
+    ''' Adviser斷線時重新連線
+    ''' </summary>
+    Public Sub SetStrategyConnect()
+        If websocket IsNot Nothing AndAlso websocket.State = WebSocket4Net.WebSocketState.Closed Then ClientStatus = False
+        CreateClientConnect()
+    End Sub
+
+    ''' <summary>
+    ''' 顯示使用權限剩餘天數，7天內顯示提醒
+    ''' </summary>
+    Public Sub GetDueday()
+        If Dueday = Nothing Then Exit Sub
+        Dim Days = (Dueday - Today).Days
+        Btn_ShowDueday.Text = "使用權限即將到期，剩餘天數 : " & Days
+        Btn_ShowDueday.Visible = Days <= 7
+    End Sub
+
+    ''' <summary>
+    ''' 開盤時間(日盤08:45、夜盤15:00)更新庫存與權益
+    ''' </summary>
+    Public Sub CheckOpeningTime()
+        If Now.ToString("HH:mm") = "08:45" Or Now.ToString("HH:mm") = "15:00" Then Restart_Acc_Qty()
+    End Sub
 End Class

@@ -2,8 +2,9 @@
 Public Class LoginTests
     <Fact>
     Sub StartOpensLoginWithSavedBroker()
-        BelsaVel.My.MySettings.Default.Broker_Name = "康和"
         Dim Login = StartProgram()
+        BelsaVel.My.MySettings.Default.Broker_Name = "康和"
+        GetType(Form).GetMethod("OnLoad", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Login, {EventArgs.Empty})
         Assert.True(Login.Visible)
         Assert.Equal("康和", Login.Btn_Login.Text)
         Assert.Equal("安裝康和API", Login.Lab_SetupAPI.Text)

@@ -11,6 +11,15 @@ Namespace My
             End Get
         End Property
 
+        ' Mono saves a setting left at its default as empty, and takes the same string set again
+        ' as no change: every setting is set to a copy of its value before saving.
+        Public Overrides Sub Save()
+            For Each P As Global.System.Configuration.SettingsProperty In Properties
+                Me(P.Name) = If(TypeOf Me(P.Name) Is String, New String(CStr(Me(P.Name)).ToCharArray()), Me(P.Name))
+            Next
+            MyBase.Save()
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
         Public Property Apply_IP() As String
             Get

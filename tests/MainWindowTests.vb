@@ -1,0 +1,70 @@
+<Collection("Program")>
+Public Class MainWindowTests
+    ' Signs in through the login window against the host stand-in and returns the main window.
+    Shared Function SignIn() As BelsaVel.FenriRen
+        Dim Main = BelsaVel.My.MyProject.Forms.FenriRen
+        If Main.Visible Then Return Main
+        Dim Login = StartProgram()
+        Login.TB_Login_ID.Text = "demo"
+        Login.TB_Login_PW.Text = "1234"
+        Click(Login.Btn_Login)
+        WaitFor(Function() Main.Visible)
+        Return Main
+    End Function
+
+    <Fact>
+    Sub SignInShowsReasonOrOpensMainWindow()
+        Dim Login = StartProgram()
+        Login.TB_Login_ID.Text = ""
+        Click(Login.Btn_Login)
+        Assert.Equal("請輸入帳號與密碼", Login.Lab_CreateError.Text)
+        Login.TB_Login_ID.Text = "demo"
+        Login.TB_Login_PW.Text = "999"
+        Click(Login.Btn_Login)
+        WaitFor(Function() Login.Lab_CreateError.Text = "密碼錯誤")
+        Assert.Equal("密碼錯誤", Login.Lab_CreateError.Text)
+        Assert.True(Login.GroupBox_CreateError.Visible)
+        Assert.True(SignIn().Visible)
+        Assert.False(Login.Visible)
+    End Sub
+
+    <Fact>
+    Sub MainWindowStartBuildsTablesAndLog()
+        Dim Main = SignIn()
+        Assert.Equal("代碼", CType(Main.BindingSource_Acc_List.DataSource, DataTable).PrimaryKey(0).ColumnName)
+        Main.Log_Add("系統", "測試日誌", True, False)
+        Main.Log_Add("系統", "背景日誌", False, False)
+        Dim Log = CType(Main.BindingSource_Log.DataSource, DataTable)
+        Assert.Equal("測試日誌", Log.Rows(Log.Rows.Count - 1)("訊息"))
+        Assert.Equal(0, Log.Select("訊息='背景日誌'").Length)
+    End Sub
+
+    <Fact>
+    Sub UserConfigIsReadBackFromDB()
+        Dim Main = SignIn()
+        Main.SetUserConfig("註冊姓名", "王小明")
+        Main.CreateSystemConfig()
+        Assert.Equal("王小明", Main.GetUserConfig("註冊姓名"))
+    End Sub
+
+    <Fact>
+    Sub HostMessageReachesMainWindow()
+        Dim Main = SignIn()
+        WaitFor(Function() Main.Btn_Strategy_Connect.Text = "連線")
+        Host.StandardInput.WriteLine("{""Type"":""到期日"",""到期日"":""" & Today.AddDays(3).ToString("yyyy/MM/dd") & """}")
+        WaitFor(Function() Main.Btn_ShowDueday.Text.EndsWith(": 3"))
+        Assert.Equal("使用權限即將到期，剩餘天數 : 3", Main.Btn_ShowDueday.Text)
+    End Sub
+
+    <Fact>
+    Sub ExeDateAsksForOldComponentsOnly()
+        Dim Main = SignIn()
+        Dim Path = IO.Path.GetTempFileName()
+        IO.File.SetLastWriteTime(Path, New Date(2021, 5, 1))
+        Assert.True(Main.GetExeDate(Path, "log4net.dll"))
+        Assert.False(Main.GetExeDate(Path, "unknown.dll"))
+        IO.File.SetLastWriteTime(Path, New Date(2022, 5, 1))
+        Assert.False(Main.GetExeDate(Path, "log4net.dll"))
+        IO.File.Delete(Path)
+    End Sub
+End Class
