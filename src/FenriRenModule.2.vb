@@ -4,12 +4,12 @@ Imports Guna.UI2.WinForms.Helpers
 Partial Public Class FenriRenModule
     Inherits System.Windows.Forms.Form
 
-    Private Sub FenriRenModule_Load(sender As Object, e As EventArgs)
+    Private Sub FenriRenModule_Load(sender As Object, e As EventArgs) Handles Me.Load
         SetEasyModel(My.Settings.TRModule_EasyModel)
         SetSpecalCondition()
     End Sub
 
-    Private Sub FenriRenModule_Shown(sender As Object, e As EventArgs)
+    Private Sub FenriRenModule_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         ActionGo = True
         ' The scroll helpers are built only once the form is shown. Resize events fired before
         ' then find them Nothing, which is why the resize handlers check first.
@@ -25,7 +25,7 @@ Partial Public Class FenriRenModule
         vScrollHelper_Settlement.UpdateScrollBar()
     End Sub
 
-    Private Sub FlowLayoutPanel_Module_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Module_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Module.Resize
         If vScrollHelper_Module IsNot Nothing Then vScrollHelper_Module.UpdateScrollBar()
     End Sub
 
@@ -35,11 +35,11 @@ Partial Public Class FenriRenModule
     End Sub
 
 
-    Private Sub DataGridView_Settlement_Resize(sender As Object, e As EventArgs)
+    Private Sub DataGridView_Settlement_Resize(sender As Object, e As EventArgs) Handles DataGridView_Settlement.Resize
         If vScrollHelper_Settlement IsNot Nothing Then vScrollHelper_Settlement.UpdateScrollBar()
     End Sub
 
-    Private Sub Btn_BackPage_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_BackPage_Click(sender As Object, e As EventArgs) Handles Btn_BackPage.Click
         ' Leaving is blocked while the rollover tab still holds an unsaved list. The function
         ' shows its own message, so nothing more is needed here.
         If CheckCreateListStatus() = False Then Exit Sub

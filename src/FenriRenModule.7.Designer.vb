@@ -148,42 +148,49 @@ Partial Public Class FenriRenModule
         '
         'Column2
         '
+        Column2.DataPropertyName = "商品"
         Column2.HeaderText = "商品"
         Column2.Name = "Column2"
         Column2.Width = 60
         '
         'DataGridViewTextBoxColumn1
         '
+        DataGridViewTextBoxColumn1.DataPropertyName = "日期"
         DataGridViewTextBoxColumn1.HeaderText = "日期"
         DataGridViewTextBoxColumn1.Name = "DataGridViewTextBoxColumn1"
         DataGridViewTextBoxColumn1.Width = 80
         '
         'DataGridViewTextBoxColumn2
         '
+        DataGridViewTextBoxColumn2.DataPropertyName = "時間"
         DataGridViewTextBoxColumn2.HeaderText = "時間"
         DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         DataGridViewTextBoxColumn2.Width = 50
         '
         'DataGridViewTextBoxColumn3
         '
+        DataGridViewTextBoxColumn3.DataPropertyName = "舊月份"
         DataGridViewTextBoxColumn3.HeaderText = "舊月份"
         DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
         DataGridViewTextBoxColumn3.Width = 60
         '
         'DataGridViewTextBoxColumn4
         '
+        DataGridViewTextBoxColumn4.DataPropertyName = "新月份"
         DataGridViewTextBoxColumn4.HeaderText = "新月份"
         DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
         DataGridViewTextBoxColumn4.Width = 60
         '
         'Column1
         '
+        Column1.DataPropertyName = "啟用"
         Column1.HeaderText = "啟用"
         Column1.Name = "Column1"
         Column1.Width = 40
         '
         '狀態
         '
+        狀態.DataPropertyName = "狀態"
         狀態.HeaderText = "狀態"
         狀態.Name = "狀態"
         狀態.Width = 40
