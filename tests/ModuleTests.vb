@@ -12,10 +12,11 @@ Public Class ModuleTests
         BelsaVel.My.MySettings.Default.Apply_Port = "8089"
     End Sub
 
-    Function OpenModuleWindow() As BelsaVel.FenriRenModule
+    ' The main window is up (its log and holdings are read); Btn_Setup_Module opens the module window.
+    Function ModuleWindow(Open As Boolean) As BelsaVel.FenriRenModule
         Dim Main = BelsaVel.My.Forms.FenriRen
         Main.Show()
-        Click(Main.Btn_Setup_Module)
+        If Open Then Click(Main.Btn_Setup_Module)
         Application.DoEvents()
         Return BelsaVel.My.Forms.FenriRenModule
     End Function
@@ -30,7 +31,7 @@ Public Class ModuleTests
 
     <Fact>
     Sub ModuleButtonOpensWindowOverOverlayAndBackPageClosesBoth()
-        Dim M = OpenModuleWindow()
+        Dim M = ModuleWindow(True)
         Dim Main = BelsaVel.My.Forms.FenriRen
         Assert.True(M.Visible)
         Assert.True(BelsaVel.My.Forms.CTOpacityScreen.Visible)
@@ -52,7 +53,7 @@ Public Class ModuleTests
 
     <Fact>
     Sub BackPageWithUnsavedRolloverListShowsMessageAndStays()
-        Dim M = OpenModuleWindow()
+        Dim M = ModuleWindow(True)
         CreateModule(M, "測試換倉")
         Try
             Assert.Equal(1, M.TabControlExt_ModuleName.SelectedIndex)
@@ -75,7 +76,7 @@ Public Class ModuleTests
 
     <Fact>
     Sub SavedModulesAreReadBackByANewWindow()
-        Dim M = OpenModuleWindow()
+        Dim M = ModuleWindow(False)
         CreateModule(M, "測試儲存")
         Try
             M.SaveDataTable()
@@ -94,7 +95,7 @@ Public Class ModuleTests
 
     <Fact>
     Sub DueRolloverMovesModuleToNewMonth()
-        Dim M = OpenModuleWindow()
+        Dim M = ModuleWindow(False)
         CreateModule(M, "測試到期")
         Try
             Dim Near = M.GetCurrectSymbCode("測試到期")
