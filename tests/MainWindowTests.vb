@@ -2,14 +2,12 @@
 Public Class MainWindowTests
     ' Signs in through the login window against the host stand-in and returns the main window.
     Shared Function SignIn() As BelsaVel.FenriRen
-        Dim Main = BelsaVel.My.MyProject.Forms.FenriRen
-        If Main.Visible Then Return Main
         Dim Login = StartProgram()
         Login.TB_Login_ID.Text = "demo"
         Login.TB_Login_PW.Text = "1234"
         Click(Login.Btn_Login)
-        WaitFor(Function() Main.Visible)
-        Return Main
+        WaitFor(Function() Not Login.Visible)
+        Return BelsaVel.My.MyProject.Forms.FenriRen
     End Function
 
     <Fact>
