@@ -38,7 +38,7 @@ Partial Public Class CTActionCenter
         Guna2VScrollBar_Add_Signal.VerticalScroll.Maximum = FlowLayoutPanel_Add_Signal.VerticalScroll.Maximum
     End Sub
 
-    Private Sub FlowLayoutPanel_Add_Group_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Add_Group_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Add_Group.Resize
         '視窗縮放時要更新ScrollBar，不然scroll功能會有bug
         If vScrollHelper_Add_Group IsNot Nothing Then
             vScrollHelper_Add_Group.UpdateScrollBar()
@@ -52,14 +52,14 @@ Partial Public Class CTActionCenter
         End If
     End Sub
 
-    Private Sub FlowLayoutPanel_Add_Module_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Add_Module_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Add_Module.Resize
         '視窗縮放時要更新ScrollBar，不然scroll功能會有bug
         If vScrollHelper_Add_Model IsNot Nothing Then
             vScrollHelper_Add_Model.UpdateScrollBar()
         End If
     End Sub
 
-    Private Sub FlowLayoutPanel_Add_Signal_Resize(sender As Object, e As EventArgs)
+    Private Sub FlowLayoutPanel_Add_Signal_Resize(sender As Object, e As EventArgs) Handles FlowLayoutPanel_Add_Signal.Resize
         '視窗縮放時要更新ScrollBar，不然scroll功能會有bug
         If vScrollHelper_Add_Signal IsNot Nothing Then
             vScrollHelper_Add_Signal.UpdateScrollBar()
@@ -153,7 +153,7 @@ Partial Public Class CTActionCenter
     End Sub
 
     '綁入所有ActionCenter按鈕事件
-    Private Sub Bnt_Add_Group_OK_Click(sender As Object, e As EventArgs) Handles Btn_DelStrategy_OK.Click
+    Private Sub Bnt_Add_Group_OK_Click(sender As Object, e As EventArgs) Handles Btn_DelStrategy_OK.Click, Bnt_Add_Group_OK.Click, Btn_Log_ProblemUpload_OK.Click, Btn_OnlineUpdate_OK.Click, Btn_ReBackup_OK.Click, Btn_Del_Module_OK.Click, Btn_Add_Module_OK.Click, Btn_TradSwitch_OK.Click, Btn_Del_Signal_OK.Click, Btn_OrderSync_OK.Click, Btn_OrderClose_OK.Click, Btn_Del_GroupList_OK.Click, Btn_NoSignal_OK.Click, Btn_NoAccQty_OK.Click
 
         ' Buttons are routed by their Name string, so renaming one drops it from every case. A
         ' sender that is not a Guna2Button throws InvalidCastException.
@@ -212,14 +212,14 @@ Partial Public Class CTActionCenter
         CloseFrom(AvtionCenterSwitch)
     End Sub
 
-    Private Sub Btn_Exit_OK_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Exit_OK_Click(sender As Object, e As EventArgs) Handles Btn_Exit_OK.Click
         CTLogin.SetLoginReturn("登出回報")
         CloseFrom(True)
         ' Login return is reported and the dialog hidden before the trading window exits.
         FenriRen.SetExit()
     End Sub
 
-    Private Sub Bnt_Add_Group_Cancel_Click(sender As Object, e As EventArgs)
+    Private Sub Bnt_Add_Group_Cancel_Click(sender As Object, e As EventArgs) Handles Bnt_Add_Group_Cancel.Click, Btn_Log_ProblemUpload_Cancel.Click, Btn_OnlineUpdate_Cancel.Click, Btn_ReBackup_Cancel.Click, Btn_Del_Module_Cancel.Click, Btn_Add_Signal_Cancel.Click, Btn_Add_Module_Cancel.Click, Btn_Del_Signal_Cancel.Click, Btn_TradSwitch_Cancel.Click, Btn_OrderSync_Cancel.Click, Btn_OrderClose_Cancel.Click, Btn_Exit_Cancel.Click, Btn_Del_GroupList_Cancel.Click, Btn_Strategy_Cancel.Click, Btn_SearchNoMoulde_Cancel.Click
         Dim clickButton As Guna.UI2.WinForms.Guna2Button = DirectCast(sender, Guna.UI2.WinForms.Guna2Button)
         Dim AvtionCenterSwitch As Boolean = True
         Select Case clickButton.Name
@@ -231,7 +231,7 @@ Partial Public Class CTActionCenter
         CloseFrom(AvtionCenterSwitch)
     End Sub
 
-    Private Sub Btn_Log_Upload_Cancel_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Log_Upload_Cancel_Click(sender As Object, e As EventArgs) Handles Btn_Log_Upload_Cancel.Click, Btn_Log_Upload_OK.Click
         Dim clickButton As Guna.UI2.WinForms.Guna2Button = DirectCast(sender, Guna.UI2.WinForms.Guna2Button)
         Select Case clickButton.Name
             Case "Btn_Log_Upload_Cancel"

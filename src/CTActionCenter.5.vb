@@ -61,11 +61,11 @@ Partial Public Class CTActionCenter
             .Left = If(status = True, 13, 27)
         End With
     End Sub
-    Private Sub Panel_TradSwitch_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Panel_TradSwitch_MouseDown(sender As Object, e As MouseEventArgs) Handles Panel_TradSwitch.MouseDown
         mPoint = New Point(e.X, e.Y)
         FenriRen.BringToFront()
     End Sub
-    Private Sub Panel_TradSwitch_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub Panel_TradSwitch_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel_TradSwitch.MouseMove
         If e.Button = MouseButtons.Left Then
             ' Moves the form by how far the cursor has travelled since the press point stored in
             ' MouseDown.
