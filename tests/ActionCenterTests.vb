@@ -6,8 +6,9 @@ Imports BelsaVel
 Public Class ActionCenterTests
     ' The main window as the program opens it after sign-in (login hidden, FenriRen shown).
     Private Function OpenMain() As FenriRen
-        BelsaVel.My.MySettings.Default.Apply_IP = "127.0.0.1"
-        BelsaVel.My.MySettings.Default.Apply_Port = "8089"
+        ' Mono may have saved these settings empty (user.config of an earlier run): the defaults.
+        If BelsaVel.My.MySettings.Default.Apply_IP = "" Then BelsaVel.My.MySettings.Default.Apply_IP = "127.0.0.1"
+        If BelsaVel.My.MySettings.Default.Apply_Port = "" Then BelsaVel.My.MySettings.Default.Apply_Port = "8089"
         StartProgram().Hide()
         Dim Main = Forms.FenriRen
         Main.Show()
@@ -159,7 +160,8 @@ Public Class ActionCenterTests
         Main.SetExit()
         Assert.True(Main.IsDisposed)
         Assert.True(Login.IsDisposed)
-        ' The program has ended: the next test starts it anew.
-        GetType(Program).GetField("MainApplication", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, Nothing)
+        ' The program has ended: the next test starts on a new login window, as a new run would.
+        Dim App = GetType(Program).GetField("MainApplication", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        App.GetType().GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(App, Forms.CTLogin)
     End Sub
 End Class
