@@ -17,7 +17,7 @@ Partial Public Class CTActionCenter
         End Try
     End Sub
 
-    Private Sub Btn_Add_Signal_OK_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Add_Signal_OK_Click(sender As Object, e As EventArgs) Handles Btn_Add_Signal_OK.Click
         Dim btn_sender As Guna.UI2.WinForms.Guna2Button = sender
         Dim btn_Name As String = btn_sender.Name
         Select Case btn_Name
@@ -138,8 +138,8 @@ Partial Public Class CTActionCenter
         Else
             ' Compute counts the rows that match the filter, and the result is written in the form
             ' SetSelectAllChange reads back.
-            Lab_SelectCount.Text = "選取 : " & If(dt_GroupSignal Is Nothing, 0, FenriRen.GetNullChange(dt_GroupSignal.Compute("Count(選取)", "選取='True'")))
-            Lab_UsedCount.Text = "已使用 : " & If(dt_GroupSignal Is Nothing, 0, FenriRen.GetNullChange(dt_GroupSignal.Compute("Count(已使用)", "已使用='True'")))
+            Lab_SelectCount.Text = "選取 : " & If(dt_GroupSignal Is Nothing, 0, CTMoneymanagement.GetNullChange(dt_GroupSignal.Compute("Count(選取)", "選取='True'")))
+            Lab_UsedCount.Text = "已使用 : " & If(dt_GroupSignal Is Nothing, 0, CTMoneymanagement.GetNullChange(dt_GroupSignal.Compute("Count(已使用)", "已使用='True'")))
         End If
         SetSelectAllChange()
     End Sub
@@ -165,7 +165,7 @@ Partial Public Class CTActionCenter
         End Try
     End Sub
 
-    Private Sub Btn_Add_Signal_SelectAll_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Add_Signal_SelectAll_Click(sender As Object, e As EventArgs) Handles Btn_Add_Signal_SelectAll.Click
         Try
             Dim IC As New ImageConverter()
 
@@ -208,7 +208,7 @@ Partial Public Class CTActionCenter
         End If
     End Sub
 
-    Private Sub Btn_AddSignal_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_AddSignal_Click(sender As Object, e As EventArgs) Handles Btn_AddSignal.Click
         SetScrollBarShow(Btn_AddSignal.Checked)
     End Sub
 

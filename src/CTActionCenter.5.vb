@@ -52,7 +52,7 @@ Partial Public Class CTActionCenter
         End If
         Return (Not SelectModule = "")
     End Function
-    Private Sub Btn_SelectModel_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_SelectModel_Click(sender As Object, e As EventArgs) Handles Btn_SelectModel.Click
         SetScrollBarShow2(Btn_SelectModel.Checked)
     End Sub
     Sub SetScrollBarShow2(status As Boolean)

@@ -1171,6 +1171,15 @@ Namespace Guna.UI2.WinForms
         Inherits DataGridView
 
         Public ReadOnly Property ThemeStyle As New DataGridViewTheme
+
+        ''' <summary>An image cell bound to DBNull shows its style's NullValue, as on .NET (Mono's grid throws converting DBNull while painting).</summary>
+        Protected Overrides Sub OnCellFormatting(e As DataGridViewCellFormattingEventArgs)
+            MyBase.OnCellFormatting(e)
+            If TypeOf e.Value Is DBNull AndAlso TypeOf Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
+                e.Value = TryCast(e.CellStyle.NullValue, Image)
+                e.FormattingApplied = True
+            End If
+        End Sub
     End Class
 
     Public Class Guna2ContextMenuStrip
