@@ -180,12 +180,47 @@ Partial Public Class FenriRen
                 Case "到期日"
                     If Msg.Value(Of String)("到期日") <> "" Then Dueday = CDate(Msg.Value(Of String)("到期日"))
                     GetDueday()
+                Case "策略列表"
+                    dt_StrategyList = GetAdviserTable(Msg, "策略名稱")
+                    dt_StrategyList.Columns.Add("訂閱Check", Type.GetType("System.Boolean"))
+                    dt_StrategyList.Columns.Add("訂閱Img", Type.GetType("System.Byte[]"))
+                    BindingSource_StrategyList.DataSource = dt_StrategyList
+                    SetUpdateSubStatus_GPT()
+                Case "訂閱方案"
+                    dt_SubSignal = GetAdviserTable(Msg, "訂閱方案")
+                    GetSignalDueday()
                 Case Else
                     Log_Add("系統", "Adviser訊息，" & sMsg, False, False)
             End Select
         Catch ex As Exception
             Log_Add("異常", "Adviser訊息，" & ex.Message, True, True)
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' Adviser送來的列表(Data)轉為資料表，Key為主鍵
+    ''' </summary>
+    Private Function GetAdviserTable(Msg As Newtonsoft.Json.Linq.JObject, Key As String) As DataTable
+        Dim DT = Newtonsoft.Json.JsonConvert.DeserializeObject(Of DataTable)(Msg("Data").ToString())
+        DT.PrimaryKey = {DT.Columns(Key)}
+        Return DT
+    End Function
+
+    ''' <summary>
+    ''' 訂閱訊號7天內到期時提醒(使用權限提醒優先)
+    ''' </summary>
+    Public Sub GetSignalDueday()
+        If dt_SubSignal Is Nothing OrElse Btn_ShowDueday.Visible And Btn_ShowDueday.Text.StartsWith("使用權限") Then Exit Sub
+        Dim Days = dt_SubSignal.Select().Select(Function(DR) (CDate(DR("到期日")) - Today).Days).Where(Function(D) D >= 0).DefaultIfEmpty(Integer.MaxValue).Min()
+        Btn_ShowDueday.Text = "訂閱訊號即將到期，剩餘天數 : " & Days
+        Btn_ShowDueday.Visible = Days <= 7
+    End Sub
+
+    ''' <summary>
+    ''' 每分鐘自動備份訊號與庫存
+    ''' </summary>
+    Public Sub SetAutoBackup()
+        SetImBackup()
     End Sub
 
     ''' <summary>
