@@ -20,7 +20,7 @@ Partial Public Class FenriRenModule
         Try
             dt_Module = New DataTable("Module")
             With dt_Module.Columns
-                For Each sName In {"模組名稱", "交易所", "商品", "委託方式"}
+                For Each sName In {"模組名稱", "商品", "交易所", "委託方式"}
                     .Add(sName, Type.GetType("System.String"))
                 Next
                 .Add("讓點", Type.GetType("System.Double"))

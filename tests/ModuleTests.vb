@@ -8,14 +8,12 @@ Public Class ModuleTests
         For Each F In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "DB"))
             IO.File.Copy(F, IO.Path.Combine(DB, IO.Path.GetFileName(F)), True)
         Next
-        BelsaVel.My.MySettings.Default.Apply_IP = "127.0.0.1"
-        BelsaVel.My.MySettings.Default.Apply_Port = "8089"
     End Sub
 
-    ' The main window is up (its log and holdings are read); Btn_Setup_Module opens the module window.
+    ' Signed in, the main window is up (its log and holdings are read); Btn_Setup_Module opens the module window.
     Function ModuleWindow(Open As Boolean) As BelsaVel.FenriRenModule
         Dim Main = BelsaVel.My.Forms.FenriRen
-        Main.Show()
+        If Not Main.Visible Then Main = MainWindowTests.SignIn()
         If Open Then Click(Main.Btn_Setup_Module)
         Application.DoEvents()
         Return BelsaVel.My.Forms.FenriRenModule
