@@ -50,6 +50,7 @@ Partial Public Class CTLogin
         LogingSuccess = Msg.Value(Of String)("Result") = "成功"
         If LogingSuccess Then
             Me.Hide()
+            FenriRen.CircleBtn_Broker.Text = Btn_Login.Text
             FenriRen.Show()
         Else
             SetCreateError(Msg.Value(Of String)("Msg"))

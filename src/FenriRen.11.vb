@@ -96,14 +96,12 @@ Partial Public Class FenriRen
                 AccDR("庫存") = 0
                 AccDR("均價") = 0
                 dt_Acc_List.Rows.Add(AccDR)
-                Create_Acc_Object(AccDR)
             Next
 
             For Each AccDR As DataRow In dt_Acc_List.Select()
                 AccDR("訊號") = If(SignalQty.ContainsKey(AccDR("代碼")), SignalQty(AccDR("代碼")), 0)
                 AccDR("狀態") = AccDR("訊號") = AccDR("庫存")
-                Dim Lab() As Control = FlowLayoutPanel_Account_List.Controls.Find("AccSignalQty_" & AccDR("代碼"), True)
-                If Lab.Length > 0 Then Lab(0).Text = AccDR("訊號")
+                Update_Acc_Object(AccDR)
             Next
         Catch ex As Exception
             Log_Add("異常", "更新庫存訊號口數程序，" & ex.Message, True, True)

@@ -16,11 +16,14 @@ Partial Public Class FenriRen
         CreateOrderNoTable()
         CreateAccListTable()
         CreateGroupSignalTable()
+        CreateOrderStatusTables()
         Timer_ClearMemory.Start()
     End Sub
 
     Private Sub FenriRen_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         SetScrollBar()
+        SetAccListObject()
+        Restart_Acc_Qty()
         ShownStatus = True
         CreateClientConnect()
         GetAPObject()

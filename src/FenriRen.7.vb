@@ -175,10 +175,6 @@ Partial Public Class FenriRen
 #End Region
 
 #Region "庫存列表"
-    Private Sub FenriRen_Shown_AccList(sender As Object, e As EventArgs) Handles Me.Shown
-        SetAccListObject()
-    End Sub
-
     ''' <summary>
     ''' 庫存列表(dt_Acc_List)每個商品一個庫存物件：補建缺少的，移除已不在列表的
     ''' </summary>
@@ -189,8 +185,7 @@ Partial Public Class FenriRen
             Next
             ' 依庫存列表的排序(BindingSource_Acc_List.Sort)依序建立
             For Each DR As DataRow In BindingSource_Acc_List.List.Cast(Of DataRowView).Select(Function(DRV) DRV.Row).ToArray()
-                If .Controls.ContainsKey("AccPn_" & DR("代碼")) Then Continue For
-                Create_Acc_Object(DR("商品").ToString, DR("代碼").ToString, DR("均價").ToString, DR("訊號").ToString, DR("庫存").ToString, DR("時間").ToString, Not IsDBNull(DR("狀態")) AndAlso DR("狀態"))
+                Update_Acc_Object(DR)
             Next
         End With
         If vScrollHelper_Account_List IsNot Nothing Then vScrollHelper_Account_List.UpdateScrollBar()

@@ -11,7 +11,7 @@ Partial Public Class FenriRen
     ''' <summary>
     ''' 委託追蹤資料表：部位檢查、市價委託追蹤、選擇權庫存
     ''' </summary>
-    Private Sub FenriRen_Load_Order(sender As Object, e As EventArgs) Handles Me.Load
+    Public Sub CreateOrderStatusTables()
         dt_OrderQtyStatus = New DataTable("OrderQtyStatus")
         With dt_OrderQtyStatus.Columns
             .Add("代碼", Type.GetType("System.String"))
@@ -43,16 +43,6 @@ Partial Public Class FenriRen
         Catch ex As Exception
             Log_Add("異常", "初始化選擇權庫存元件，" & ex.Message, True, True)
         End Try
-    End Sub
-
-    ''' <summary>
-    ''' 開啟主畫面：每筆庫存一張卡片，並向券商更新庫存與權益
-    ''' </summary>
-    Private Sub FenriRen_Shown_Acc(sender As Object, e As EventArgs) Handles Me.Shown
-        For Each DR In dt_Acc_List.Select()
-            Update_Acc_Object(DR)
-        Next
-        Restart_Acc_Qty()
     End Sub
 
     ''' <summary>
