@@ -1,7 +1,12 @@
-<Collection("Program")>
-Public Class ModuleTests
-    ' The program reads DB\ under Application.StartupPath, which under the test host is the host's
-    ' folder: the shipped exchange lists are copied there first.
+' The program reads DB\ under Application.StartupPath, which under the test host is the host's
+' folder: the exchange lists shipped beside BelsaVel.exe are copied there before any test of the
+' collection creates the module window.
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ShippedDB)
+End Class
+
+Public Class ShippedDB
     Sub New()
         Dim DB = IO.Path.Combine(Application.StartupPath, "DB")
         IO.Directory.CreateDirectory(DB)
@@ -9,6 +14,10 @@ Public Class ModuleTests
             IO.File.Copy(F, IO.Path.Combine(DB, IO.Path.GetFileName(F)), True)
         Next
     End Sub
+End Class
+
+<Collection("Program")>
+Public Class ModuleTests
 
     ' Signed in, the main window is up (its log and holdings are read); Btn_Setup_Module opens the module window.
     Function ModuleWindow(Open As Boolean) As BelsaVel.FenriRenModule
