@@ -508,7 +508,6 @@ Partial Public Class FenriRen
         Guna2Panel15.ShadowDecoration.Shadow = New Padding(2, 0, 2, 3)
         Guna2Panel15.Size = New Size(326, 314)
         Guna2Panel15.TabIndex = 18
-        Guna2Panel15.Visible = False
         ' 
         ' Guna2ImageButton1
         ' 

@@ -2,16 +2,16 @@ Imports System.Reflection
 Imports BelsaVel
 Imports System.Drawing
 
-' Money management (job 18). Sign-in does not open the main window yet, so the main window is
-' shown directly, as the login would, and the money window is opened from its settings button.
+' Money management (job 18): signed in, the money window opens from the main window's settings.
 <Collection("Program")>
 Public Class MoneyTests
-    Private ReadOnly Main As FenriRen = BelsaVel.My.MyProject.Forms.FenriRen
+    Private Main As FenriRen
 
     Private Function OpenMoney(Equity As String, Optional FromSettings As Boolean = False) As CTMoneymanagement
-        If Not Main.Visible Then Main.Show() : Application.DoEvents()
+        Main = BelsaVel.My.Forms.FenriRen
+        If Not Main.Visible Then Main = MainWindowTests.SignIn()
         Main.Lab_Acc_Money_NTD.Text = Equity
-        Dim Money = BelsaVel.My.MyProject.Forms.CTMoneymanagement
+        Dim Money = BelsaVel.My.Forms.CTMoneymanagement
         If FromSettings Then Click(Main.Btn_Setup_MoneyManage) Else Money.Show()
         Application.DoEvents()
         Return Money
@@ -21,11 +21,11 @@ Public Class MoneyTests
         Return CType(Main.BindingSource_Log.DataSource, DataTable).Select("訊息 LIKE '" & Msg & "*'").Length
     End Function
 
-    <Fact(Skip:="Needs FenriRen.SetOpacityScreen (issue 4) and a FenriRenModule that builds under Mono (issue 5): the overlay's Move handler places it")>
+    <Fact>
     Sub SettingsButtonOpensMoneyWindowOverTheOverlay()
         Dim Money = OpenMoney("500,000", True)
         Assert.True(Money.Visible And Money.TopMost)
-        Assert.True(BelsaVel.My.MyProject.Forms.CTOpacityScreen.Visible)
+        Assert.True(BelsaVel.My.Forms.CTOpacityScreen.Visible)
         Assert.Equal(New Point(Main.Left + Main.pnMenu.Width + 6, Main.Top + Main.pnHeader.Height + 3), Money.Location)
     End Sub
 
@@ -37,6 +37,7 @@ Public Class MoneyTests
         Assert.Equal("目標金額 : -10,000", Money.Lab_Loss_TargetMoney_TWD.Text)
         Assert.Equal("-10,000", Money.TB_Loss_Action_TWD.Text)
         Assert.True(Money.Lab_Loss_TargetMoney_TWD.Visible)
+        Assert.Equal(-10000, Money.SumActionLossMoney_TWD())
     End Sub
 
     <Fact>
@@ -50,19 +51,24 @@ Public Class MoneyTests
     End Sub
 
     <Fact>
-    Sub SettingsAreKeptUnderDB()
-        Dim Money = OpenMoney("500,000")
-        Click(Money.Btn_Loss_Ratio_USD)
-        Money.TB_Loss_Target_USD.Text = "3"
+    Sub BackPageKeepsSettingsUnderDBAndShowsTargetsOnMainWindow()
+        Dim Money = OpenMoney("500,000", True)
+        Click(Money.Btn_Loss_Ratio_TWD)
+        Money.TB_Loss_Target_TWD.Text = "2"
+        If Not Money.Btn_Loss_StartBtn_TWD.Checked Then Click(Money.Btn_Loss_StartBtn_TWD)
+        If Money.Btn_Loss_StartBtn_USD.Checked Then Click(Money.Btn_Loss_StartBtn_USD)
         Money.TB_Loss_Stop_HH_USD.Text = "5"
         Money.CheckBox_OnlyLossClose_USD.Checked = True
-        Money.SaveDataTable()
+        Click(Money.Btn_BackPage)
         Try
-            Dim Again As New CTMoneymanagement
-            Assert.True(Again.Btn_Loss_Ratio_USD.Checked And Again.CheckBox_OnlyLossClose_USD.Checked)
-            Assert.Equal("3", Again.TB_Loss_Target_USD.Text)
-            Assert.Equal("05", Again.TB_Loss_Stop_HH_USD.Text)
-            Again.Dispose()
+            Assert.False(Money.Visible Or BelsaVel.My.Forms.CTOpacityScreen.Visible)
+            Assert.Equal("-10,000", Main.Lab_StopLossMoney_TWD.Text)
+            Assert.Equal("停用", Main.Lab_StopLossMoney_USD.Text)
+            Using Again As New CTMoneymanagement
+                Assert.True(Again.Btn_Loss_Ratio_TWD.Checked And Again.Btn_Loss_StartBtn_TWD.Checked And Again.CheckBox_OnlyLossClose_USD.Checked)
+                Assert.Equal("2", Again.TB_Loss_Target_TWD.Text)
+                Assert.Equal("05", Again.TB_Loss_Stop_HH_USD.Text)
+            End Using
         Finally
             IO.File.Delete(IO.Path.Combine(Application.StartupPath, "DB", "UserMoneyManagement"))
         End Try
@@ -98,15 +104,15 @@ Public Class MoneyTests
         Assert.Equal("23", Money.TB_Loss_Start_HH_TWD.Text)
     End Sub
 
-    <Fact(Skip:="Needs FenriRenModule.GetTWExchange (issue 5) to tell TXF is Taiwan's; passes with it")>
+    <Fact>
     Sub LossAtEstimateClosesMarketOnceUntilZeroLoss()
         Dim Money = OpenMoney("500,000")
         Click(Money.Btn_Loss_Money_TWD)
         Money.TB_Loss_Target_TWD.Text = "10000"
-        Money.TB_Loss_Start_HH_TWD.Text = Now.AddHours(-1).ToString("HH")
-        Money.TB_Loss_Stop_HH_TWD.Text = Now.AddHours(1).ToString("HH")
         Money.TB_Loss_Start_MM_TWD.Text = "00"
         Money.TB_Loss_Stop_MM_TWD.Text = "00"
+        Money.TB_Loss_Start_HH_TWD.Text = Now.AddHours(1).ToString("HH")
+        Money.TB_Loss_Stop_HH_TWD.Text = Now.AddHours(2).ToString("HH")
         Money.CheckBox_OnlyLossClose_TWD.Checked = True
         If Not Money.Btn_Loss_StartBtn_TWD.Checked Then Click(Money.Btn_Loss_StartBtn_TWD)
         Dim Groups As DataTable = Main.BindingSource_Group_Signal.DataSource
@@ -116,6 +122,9 @@ Public Class MoneyTests
         Try
             Money.SumActionLossMoney_TWD(0)
             Dim Closes = LogCount("台幣智能停損程序，【虧損金額")
+            Money.SumActionLossMoney_TWD(-10500)
+            Money.TB_Loss_Start_HH_TWD.Text = Now.AddHours(-1).ToString("HH")
+            Money.TB_Loss_Stop_HH_TWD.Text = Now.AddHours(1).ToString("HH")
             Money.SumActionLossMoney_TWD(-9000)
             Assert.Equal(Closes, LogCount("台幣智能停損程序，【虧損金額"))
             Money.SumActionLossMoney_TWD(-10000)
