@@ -115,6 +115,7 @@ Friend Module API_Broker
                 End If
             End With
         Next
+        FenriRen.SetMoneyManageCheck()
     End Sub
 
     ''' <summary>

@@ -14,4 +14,21 @@ Partial Public Class FenriRen
             .Show()
         End With
     End Sub
+
+    ''' <summary>
+    ''' 權益更新後：未平損益交給智能停損檢查(達預估停損即清倉)
+    ''' </summary>
+    Public Sub SetMoneyManageCheck()
+        CTMoneymanagement.SumActionLossMoney_TWD(Val(Lab_Acc_Profit_NTD.Text))
+        CTMoneymanagement.SumActionLossMoney_USD(Val(Lab_Acc_Profit_USD.Text))
+    End Sub
+
+    ''' <summary>
+    ''' 每日開盤重置資金管理：持有商品所屬市場依新權益重算目標
+    ''' </summary>
+    Public Sub SetReSetMoneyManage()
+        For Each Symb In dt_Acc_List.Select().Select(Function(DR) DR("商品").ToString).Distinct().ToArray()
+            CTMoneymanagement.SetReSetMoneyManagement(Symb)
+        Next
+    End Sub
 End Class

@@ -252,9 +252,11 @@ Partial Public Class FenriRen
     End Sub
 
     ''' <summary>
-    ''' 開盤時間(日盤08:45、夜盤15:00)更新庫存與權益
+    ''' 開盤時間(日盤08:45、夜盤15:00)更新庫存與權益，日盤開盤重置資金管理
     ''' </summary>
     Public Sub CheckOpeningTime()
-        If Now.ToString("HH:mm") = "08:45" Or Now.ToString("HH:mm") = "15:00" Then Restart_Acc_Qty()
+        If Now.ToString("HH:mm") <> "08:45" And Now.ToString("HH:mm") <> "15:00" Then Exit Sub
+        Restart_Acc_Qty()
+        If Now.ToString("HH:mm") = "08:45" Then SetReSetMoneyManage()
     End Sub
 End Class
