@@ -141,4 +141,10 @@ Partial Public Class FenriRen
         End With
     End Sub
 
+    ''' <summary>
+    ''' 策略 buttons show the group signals' list (清單) or chart page.
+    ''' </summary>
+    Private Sub Btn_Signal_Page_Click(sender As Object, e As EventArgs) Handles Btn_Signal_List.Click, Btn_Signal_Chart.Click
+        TabControl_Signal.SelectedTab = If(sender Is Btn_Signal_List, 訊號明細, 訊號圖示)
+    End Sub
 End Class
