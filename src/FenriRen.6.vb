@@ -106,6 +106,13 @@ Partial Public Class FenriRen
     End Sub
 
     ''' <summary>
+    ''' 日誌類別按鈕：依類別篩選日誌(全部不篩選)
+    ''' </summary>
+    Private Sub Btn_Log_Click(sender As Object, e As EventArgs) Handles Btn_Log_ALL.Click, Btn_Log_System.Click, Btn_Log_Signal.Click, Btn_Log_Deal.Click, Btn_Log_Trust.Click, Btn_Log_Error.Click, Btn_Log_API.Click
+        BindingSource_Log.Filter = If(sender Is Btn_Log_ALL, "", "類別='" & sender.Text & "'")
+    End Sub
+
+    ''' <summary>
     ''' 日誌存於 Log\yyyyMMdd.txt
     ''' </summary>
     Public Sub Log_Save(sDate As Date)

@@ -35,6 +35,11 @@ Public Class MainWindowTests
         Dim Log = CType(Main.BindingSource_Log.DataSource, DataTable)
         Assert.Equal("測試日誌", Log.Rows(Log.Rows.Count - 1)("訊息"))
         Assert.Equal(0, Log.Select("訊息='背景日誌'").Length)
+        Main.Log_Add("異常", "測試異常", True, False)
+        Click(Main.Btn_Log_Error)
+        Assert.Equal(Log.Select("類別='異常'").Length, Main.BindingSource_Log.Count)
+        Click(Main.Btn_Log_ALL)
+        Assert.Equal(Log.Rows.Count, Main.BindingSource_Log.Count)
     End Sub
 
     <Fact>
