@@ -6,14 +6,7 @@ Imports BelsaVel
 Public Class ActionCenterTests
     ' The main window as the program opens it after sign-in (login hidden, FenriRen shown).
     Private Function OpenMain() As FenriRen
-        ' Mono may have saved these settings empty (user.config of an earlier run): the defaults.
-        If BelsaVel.My.MySettings.Default.Apply_IP = "" Then BelsaVel.My.MySettings.Default.Apply_IP = "127.0.0.1"
-        If BelsaVel.My.MySettings.Default.Apply_Port = "" Then BelsaVel.My.MySettings.Default.Apply_Port = "8089"
-        StartProgram().Hide()
-        Dim Main = Forms.FenriRen
-        Main.Show()
-        Application.DoEvents()
-        Return Main
+        Return MainWindowTests.SignIn()
     End Function
 
     Private ReadOnly Property Forms As BelsaVel.My.MyProject.MyForms
@@ -150,14 +143,14 @@ Public Class ActionCenterTests
     End Sub
 
     <Fact>
-    Sub ExitButtonAsksThenExitEndsProgram()
+    Sub ExitButtonReportsLogoutAndEndsProgram()
         Dim Main = OpenMain()
         Dim Login = Forms.CTLogin
         GetType(Control).GetMethod("OnMouseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main.Btn_Close, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
         Assert.Equal("系統登出", Center.TabControlExt_ActionCenter.SelectedTab.Name)
-        ' Btn_Exit_OK reports the logout through CTLogin.SetLoginReturn (sign-in issue) before SetExit.
-        Center.CloseFrom(True)
-        Main.SetExit()
+        Click(Center.Btn_Exit_OK)
+        WaitFor(Function() HostLines.Any(Function(L) L.Contains("登出回報")))
+        Assert.Contains(HostLines, Function(L) L.Contains("""Type"":""登出回報"""))
         Assert.True(Main.IsDisposed)
         Assert.True(Login.IsDisposed)
         ' The program has ended: the next test starts on a new login window, as a new run would.

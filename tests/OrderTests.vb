@@ -2,18 +2,13 @@ Imports System.Reflection
 Imports Broker
 
 ' Orders go to the broker stand-in (stubs/Broker/SimBroker.vb); each test uses its own broker, so
-' positions never meet. GetTWExchange / GetExchangeName / GetCurrectSymbCode come with issue 5,
-' the action center's OK buttons, SetOpacityScreen and CTFollowTrading with issue 4.
+' positions never meet.
 <Collection("Program")>
 Public Class OrderTests
-    ' The main window opens signed in as the sign-in step leaves it: the ID typed in the login
-    ' window and the chosen broker; its holdings are refreshed from that broker.
+    ' Signed in, with the test's broker chosen; its holdings are refreshed from that broker.
     Private Function OpenMain(BrokerName As String) As BelsaVel.FenriRen
-        BelsaVel.My.MyProject.Forms.CTLogin.TB_Login_ID.Text = "A123456789"
-        Dim F = BelsaVel.My.MyProject.Forms.FenriRen
+        Dim F = MainWindowTests.SignIn()
         F.CircleBtn_Broker.Text = BrokerName
-        F.Show()
-        Application.DoEvents()
         F.Restart_Acc_Qty()
         Return F
     End Function

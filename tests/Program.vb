@@ -5,12 +5,22 @@ Imports System.Reflection
 Friend Module Program
     Private MainApplication As Object
     Public Host As Process
+    Public ReadOnly HostLines As New Concurrent.ConcurrentQueue(Of String)
 
     Function StartProgram() As BelsaVel.CTLogin
         If MainApplication Is Nothing Then
             Host = Process.Start(New ProcessStartInfo("mono", "CTHost.exe " & BelsaVel.My.MySettings.Default.Apply_Port & " demo:1234:" & Today.AddDays(5).ToString("yyyy/MM/dd")) With {
                 .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
             Host.StandardOutput.ReadLine()
+            ' What the host is told, read as it comes (its output never fills up).
+            Dim Reader As New Threading.Thread(Sub()
+                                                   Dim Line = Host.StandardOutput.ReadLine()
+                                                   While Line IsNot Nothing
+                                                       HostLines.Enqueue(Line)
+                                                       Line = Host.StandardOutput.ReadLine()
+                                                   End While
+                                               End Sub) With {.IsBackground = True}
+            Reader.Start()
             AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Host.Kill()
             Dim AppType = GetType(BelsaVel.CTLogin).Assembly.GetType("BelsaVel.My.MyApplication")
             MainApplication = Activator.CreateInstance(AppType)

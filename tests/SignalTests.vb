@@ -2,19 +2,14 @@ Imports System.Reflection
 
 <Collection("Program")>
 Public Class SignalTests
-    ' Opens the main window as signing in will (sign-in is not joined yet; Mono's saved settings may
-    ' hold a blank Adviser address), then gives it what the Adviser sends: one strategy per
+    ' Signs in to the main window, then gives it what the Adviser sends: one strategy per
     ' subscribed plan (B also already in the signal list, simulated, on module M1) and the plans
     ' with their due dates (C expired yesterday); the module window gets the given modules.
     Private Function OpenMain(ParamArray Modules() As String) As BelsaVel.FenriRen
-        BelsaVel.My.MySettings.Default.Apply_IP = "127.0.0.1"
-        BelsaVel.My.MySettings.Default.Apply_Port = "8089"
         For Each XmlName In {"UserGroup_Signal", "UserAcc_List"}
             IO.File.Delete(IO.Path.Combine(Application.StartupPath, "DB", XmlName))
         Next
-        Dim Main = Forms.FenriRen
-        Main.Show()
-        Application.DoEvents()
+        Dim Main = MainWindowTests.SignIn()
 
         Dim ModuleTable As DataTable = Field(Forms.FenriRenModule, "dt_Module")
         If ModuleTable Is Nothing Then
