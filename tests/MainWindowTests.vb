@@ -1,8 +1,14 @@
 <Collection("Program")>
 Public Class MainWindowTests
-    ' Signs in through the login window against the host stand-in and returns the main window.
-    Shared Function SignIn() As BelsaVel.FenriRen
+    Private Shared ReadOnly BrokerButtons As New Dictionary(Of String, String) From {
+        {"元大", "Btn_Yuanta"}, {"永豐", "Btn_SinoPac"}, {"華南", "Btn_Huannan"}, {"群益", "Btn_Capital"},
+        {"康和", "Btn_Concord"}, {"凱基", "Btn_KGI"}, {"統一", "Btn_PFCF"}}
+
+    ' Signs in through the login window against the host stand-in, with the broker chosen by its
+    ' button when one is named, and returns the main window.
+    Shared Function SignIn(Optional Broker As String = Nothing) As BelsaVel.FenriRen
         Dim Login = StartProgram()
+        If Broker IsNot Nothing Then Click(Login.Controls.Find(BrokerButtons(Broker), True)(0))
         Login.TB_Login_ID.Text = "demo"
         Login.TB_Login_PW.Text = "1234"
         Click(Login.Btn_Login)
@@ -57,6 +63,19 @@ Public Class MainWindowTests
         Host.StandardInput.WriteLine("{""Type"":""到期日"",""到期日"":""" & Today.AddDays(3).ToString("yyyy/MM/dd") & """}")
         WaitFor(Function() Main.Btn_ShowDueday.Text.EndsWith(": 3"))
         Assert.Equal("使用權限即將到期，剩餘天數 : 3", Main.Btn_ShowDueday.Text)
+    End Sub
+
+    <Fact>
+    Sub LongStrategyListArrivesWhole()
+        Dim Main = SignIn()
+        WaitFor(Function() Main.Btn_Strategy_Connect.Text = "連線")
+        Dim Items As New List(Of String)
+        For i = 1 To 400
+            Items.Add("{""策略名稱"":""長策略測測" & i & """,""交易商品"":""MTX"",""報價"":""17000"",""Max"":""5"",""Qty"":""1"",""槓桿倍數"":""2"",""Ratio"":""1"",""訊號"":""1""}")
+        Next
+        Host.StandardInput.WriteLine("{""Type"":""策略列表"",""Data"":[" & String.Join(",", Items) & "]}")
+        WaitFor(Function() Main.BindingSource_StrategyList.Count = 400)
+        Assert.Equal(400, Main.BindingSource_StrategyList.Count)
     End Sub
 
     <Fact>

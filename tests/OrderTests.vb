@@ -5,11 +5,10 @@ Imports Broker
 ' positions never meet.
 <Collection("Program")>
 Public Class OrderTests
-    ' Signed in, with the test's broker chosen; its holdings are refreshed from that broker.
+    ' Signed in, with the test's broker chosen by its button; 更新庫存 refreshes from that broker.
     Private Function OpenMain(BrokerName As String) As BelsaVel.FenriRen
-        Dim F = MainWindowTests.SignIn()
-        F.CircleBtn_Broker.Text = BrokerName
-        F.Restart_Acc_Qty()
+        Dim F = MainWindowTests.SignIn(BrokerName)
+        Click(F.Btn_Update_Acc)
         Return F
     End Function
 
@@ -75,6 +74,14 @@ Public Class OrderTests
     End Sub
 
     <Fact>
+    Sub UpdateHoldingsShowsTheBrokersEquity()
+        Dim F = OpenMain("康和")
+        Assert.Equal("1000000", F.Lab_Acc_Money_NTD.Text)
+        Assert.Equal("50000", F.Lab_Acc_Money_USD.Text)
+        Assert.Equal("康和-demo", F.Cmb_Broker_Acc.Text)
+    End Sub
+
+    <Fact>
     Sub PartialFillIsPartlyFilled()
         Dim F = OpenMain("永豐")
         SimBroker.Server("永豐").SetPrice("MXF202606", 17000, 1)
@@ -134,7 +141,7 @@ Public Class OrderTests
         Sim.SetPrice("NQ202612", 21000)
         Sim.SendOrder(F.Cmb_Broker_Acc.Text, "MXF202612", "B", 2, "MKT", 0, "TWD")
         Sim.SendOrder(F.Cmb_Broker_Acc.Text, "NQ202612", "S", 1, "MKT", 0, "USD")
-        F.Restart_Acc_Qty()
+        Click(F.Btn_Update_Acc)
         Dim Groups = Table(F, "dt_Group_Signal")
         Groups.Clear()
         Dim TwGroup = Groups.Rows.Add(Nothing, Nothing, "台指群組", "G1", "M1", "MXF")

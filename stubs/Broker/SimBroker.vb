@@ -9,9 +9,10 @@ Imports System.Text.RegularExpressions
 ' never more lots than the quote offers), cancels working orders, reports every step through
 ' OrderReport, and keeps each account's positions and equity. A symbol is its product and month
 ' (TXF202606); positions report the product.
-' Quotes and opening deposits come from SimBroker.txt beside the program, one per line:
+' Quotes and opening deposits come from Broker/SimBroker.txt beside the program, one per line:
 ' "報價,代碼,價格[,口數]" (代碼 a symbol, or a product for all its months) or "入金,幣別,金額";
-' SetPrice and Deposit change them while running.
+' SetPrice and Deposit change them while running, and so does an edit of the file: once its time
+' has changed, the next sign-in (every API call signs in first) takes the 報價 lines that changed.
 Namespace Broker
 
     Public Class SimReport
@@ -71,6 +72,9 @@ Namespace Broker
         Private ReadOnly Deposits As New Dictionary(Of String, Double)
         Private ReadOnly Accounts As New Dictionary(Of String, Account)
         Private ReadOnly Working As New List(Of Order)
+        Private ReadOnly FileName As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Broker", "SimBroker.txt")
+        Private FileTime As Date
+        Private ReadOnly FileQuotes As New Dictionary(Of String, String)
         ' Order numbers run on from the time of day across every server, so none is given twice today.
         Private Shared LastNo As Integer = CInt(Date.Now.TimeOfDay.TotalSeconds) * 10
 
@@ -86,11 +90,19 @@ Namespace Broker
 
         Private Sub New(BrokerName As String)
             Name = BrokerName
-            Dim FileName = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SimBroker.txt")
-            If Not IO.File.Exists(FileName) Then Exit Sub
+            ReadFile()
+        End Sub
+
+        ''' <summary>Reads the file when its time has changed: deposits, and each 報價 line that differs from the last read.</summary>
+        Private Sub ReadFile()
+            If Not IO.File.Exists(FileName) OrElse IO.File.GetLastWriteTime(FileName) = FileTime Then Exit Sub
+            FileTime = IO.File.GetLastWriteTime(FileName)
             For Each Line In IO.File.ReadAllLines(FileName)
                 Dim F = Line.Split(","c)
-                If F(0) = "報價" And F.Length >= 3 Then SetPrice(F(1), CDbl(F(2)), If(F.Length > 3, CInt(F(3)), Integer.MaxValue))
+                If F(0) = "報價" And F.Length >= 3 AndAlso Not (FileQuotes.ContainsKey(F(1)) AndAlso FileQuotes(F(1)) = Line) Then
+                    SetPrice(F(1), CDbl(F(2)), If(F.Length > 3, CInt(F(3)), Integer.MaxValue))
+                    FileQuotes(F(1)) = Line
+                End If
                 If F(0) = "入金" And F.Length >= 3 Then Deposits(F(1)) = CDbl(F(2))
             Next
         End Sub
@@ -100,6 +112,7 @@ Namespace Broker
             If String.IsNullOrWhiteSpace(ID) Then Throw New InvalidOperationException("身分證字號空白")
             Dim AccountNo = Name & "-" & ID
             SyncLock Me
+                ReadFile()
                 If Not Accounts.ContainsKey(AccountNo) Then
                     Dim A As New Account
                     For Each D In Deposits

@@ -1,6 +1,7 @@
 ' Stand-in for the vendor's sign-in host and Adviser, which can't be had here: a WebSocket server on
 ' 127.0.0.1. It checks sign-ins against the accounts it is started with, takes logout and problem
-' reports, and passes every line typed on its standard input on to all connected clients.
+' reports, and passes every line typed on its standard input on to all connected clients, each as one
+' binary message (UTF-8), so a long line arrives whole. It keeps serving after its input ends.
 ' Usage: CTHost <port> <ID:PW:due date yyyy/MM/dd> [more accounts]
 Imports Newtonsoft.Json.Linq
 Imports WebSocketSharp
@@ -21,10 +22,10 @@ Module Program
         Console.WriteLine("listening " & args(0))
         Dim Line = Console.ReadLine()
         While Line IsNot Nothing
-            Server.WebSocketServices.Broadcast(Line)
+            Server.WebSocketServices.Broadcast(Text.Encoding.UTF8.GetBytes(Line))
             Line = Console.ReadLine()
         End While
-        Server.Stop()
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 
     Function Reply(sType As String, Result As String, Msg As String) As String
