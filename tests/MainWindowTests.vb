@@ -6,10 +6,10 @@ Public Class MainWindowTests
 
     ' Signs in through the login window against the host stand-in, with the broker chosen by its
     ' button when one is named, and returns the main window.
-    Shared Function SignIn(Optional Broker As String = Nothing) As BelsaVel.FenriRen
+    Shared Function SignIn(Optional Broker As String = Nothing, Optional ID As String = "demo") As BelsaVel.FenriRen
         Dim Login = StartProgram()
         If Broker IsNot Nothing Then Click(Login.Controls.Find(BrokerButtons(Broker), True)(0))
-        Login.TB_Login_ID.Text = "demo"
+        Login.TB_Login_ID.Text = ID
         Login.TB_Login_PW.Text = "1234"
         Click(Login.Btn_Login)
         WaitFor(Function() Not Login.Visible)

@@ -1,7 +1,8 @@
 Imports System.Reflection
 
 ' Starts the program the way BelsaVel.exe does, without entering its message loop, with the host
-' stand-in running on the port the settings name.
+' stand-in running on the port the settings name. Its accounts: demo, and money and signal for the
+' tests that need broker accounts (Broker-ID) of their own.
 Friend Module Program
     Private MainApplication As Object
     Public Host As Process
@@ -9,7 +10,7 @@ Friend Module Program
 
     Function StartProgram() As BelsaVel.CTLogin
         If MainApplication Is Nothing Then
-            Host = Process.Start(New ProcessStartInfo("mono", "CTHost.exe " & BelsaVel.My.MySettings.Default.Apply_Port & " demo:1234:" & Today.AddDays(5).ToString("yyyy/MM/dd")) With {
+            Host = Process.Start(New ProcessStartInfo("mono", "CTHost.exe " & BelsaVel.My.MySettings.Default.Apply_Port & " demo:1234:" & Today.AddDays(5).ToString("yyyy/MM/dd") & " money:1234:2099/01/01 signal:1234:2099/01/01") With {
                 .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory})
             Host.StandardOutput.ReadLine()
             ' What the host is told, read as it comes (its output never fills up).
