@@ -18,10 +18,24 @@ Partial Public Class CTLogin
         Return ConectStatus
     End Function
 
+    ''' <summary>
+    ''' 需要時重新連線CT主機(主機晚於程式啟動或已重啟)，等候連線結果
+    ''' </summary>
+    Private Function GetCTHostReconnect() As Boolean
+        If ConectStatus Then Return True
+        CTLogin_Shown(Me, EventArgs.Empty)
+        Dim Until = Now.AddSeconds(3)
+        While ConectStatus = False And websocket.State <> WebSocket4Net.WebSocketState.Closed And Now < Until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Return ConectStatus
+    End Function
+
     Private Sub Btn_Login_Click(sender As Object, e As EventArgs) Handles Btn_Login.Click
         If TB_Login_ID.Text = "" Or TB_Login_PW.Text = "" Then
             SetCreateError("請輸入帳號與密碼")
-        ElseIf GetCTHostConnectStatus() = False Then
+        ElseIf GetCTHostReconnect() = False Then
             SetCreateError("無法連線主機")
         Else
             GroupBox_CreateError.Hide()
@@ -37,7 +51,7 @@ Partial Public Class CTLogin
     End Sub
 
     Private Sub SetHostSend(Msg As JObject)
-        If GetCTHostConnectStatus() Then websocket.Send(Msg.ToString(Newtonsoft.Json.Formatting.None))
+        If GetCTHostReconnect() Then websocket.Send(Msg.ToString(Newtonsoft.Json.Formatting.None))
     End Sub
 
     ''' <summary>

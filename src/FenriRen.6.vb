@@ -13,6 +13,8 @@ Partial Public Class FenriRen
         GetCreatFile(Application.StartupPath & "/DB")
         CreateLogTable()
         CreateSystemConfig()
+        SetTradingSwitch(GetUserConfig("交易開關") = True.ToString, "讀取交易開關設定")
+        DateTimePicker_Log.Value = Today
         CreateOrderNoTable()
         CreateAccListTable()
         CreateGroupSignalTable()
@@ -112,14 +114,22 @@ Partial Public Class FenriRen
         BindingSource_Log.Filter = If(sender Is Btn_Log_ALL, "", "類別='" & sender.Text & "'")
     End Sub
 
+    Private LogKeptDate As Date
+    Private LogKept As String()
+
     ''' <summary>
-    ''' 日誌存於 Log\yyyyMMdd.txt
+    ''' 日誌存於 Log\yyyyMMdd.txt，保留當日先前執行的日誌
     ''' </summary>
     Public Sub Log_Save(sDate As Date)
         Try
             GetCreatFile(Application.StartupPath & "/Log")
+            Dim FileName = Application.StartupPath & "/Log/" & sDate.ToString("yyyyMMdd") & ".txt"
+            If LogKept Is Nothing OrElse LogKeptDate <> sDate Then
+                LogKept = If(IO.File.Exists(FileName), IO.File.ReadAllLines(FileName), New String() {})
+                LogKeptDate = sDate
+            End If
             Dim Lines = dt_Log.Select("", "時間").Concat(dt_Log2.Select("", "時間")).Select(Function(DR) CStr(DR("日期") & " " & DR("時間") & " 【" & DR("類別") & "】" & DR("訊息")))
-            IO.File.WriteAllLines(Application.StartupPath & "/Log/" & sDate.ToString("yyyyMMdd") & ".txt", Lines)
+            IO.File.WriteAllLines(FileName, LogKept.Concat(Lines))
         Catch
         End Try
     End Sub
@@ -190,6 +200,7 @@ Partial Public Class FenriRen
                 Case "到期日"
                     If Msg.Value(Of String)("到期日") <> "" Then Dueday = CDate(Msg.Value(Of String)("到期日"))
                     GetDueday()
+                    GetSignalDueday()
                 Case "策略列表"
                     dt_StrategyList = GetAdviserTable(Msg, "策略名稱")
                     dt_StrategyList.Columns.Add("訂閱Check", Type.GetType("System.Boolean"))

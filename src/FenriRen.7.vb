@@ -188,6 +188,7 @@ Partial Public Class FenriRen
                 Update_Acc_Object(DR)
             Next
         End With
+        SetTotalStatus()
         If vScrollHelper_Account_List IsNot Nothing Then vScrollHelper_Account_List.UpdateScrollBar()
     End Sub
 #End Region

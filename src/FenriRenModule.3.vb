@@ -394,6 +394,7 @@ Partial Public Class FenriRenModule
             Pn.Visible = Not Status
         Next
         My.Settings.TRModule_EasyModel = Status
+        My.Settings.Save()
         If vScrollHelper_Module IsNot Nothing Then vScrollHelper_Module.UpdateScrollBar()
     End Sub
 

@@ -131,7 +131,7 @@ Public Class ActionCenterTests
     Sub MovingOverlayMovesMainAndKeepsDialogCentred()
         Dim Main = OpenMain()
         Click(Main.Btn_LogUpload)
-        Assert.Contains("選取" & Format(Main.DateTimePicker_Log.Value, "yyyy/MM/dd") & "日誌紀錄", Center.Lab_Log_Upload.Text)
+        Assert.Contains("選取" & Today.ToString("yyyy/MM/dd") & "日誌紀錄", Center.Lab_Log_Upload.Text)
         Dim Overlay = Forms.CTOpacityScreen
         Overlay.Location = Overlay.Location + New Size(40, 30)
         Assert.Equal(Overlay.Location, Main.Location)

@@ -65,6 +65,25 @@ Public Class MainWindowTests
         Assert.Equal("使用權限即將到期，剩餘天數 : 3", Main.Btn_ShowDueday.Text)
     End Sub
 
+    ' The minute timer backs up the holdings and greets the Adviser again; the due date it answers
+    ' with leaves the subscription notice standing.
+    <Fact>
+    Sub MinuteTickBacksUpAndKeepsSubscriptionNotice()
+        Dim Main = SignIn(ID:="money")
+        WaitFor(Function() Main.Btn_Strategy_Connect.Text = "連線")
+        Host.StandardInput.WriteLine("{""Type"":""訂閱方案"",""Data"":[{""訂閱方案"":""P1"",""到期日"":""" & Today.AddDays(3).ToString("yyyy/MM/dd") & """}]}")
+        Dim Backup = IO.Path.Combine(Application.StartupPath, "DB", "UserAcc_List")
+        IO.File.Delete(Backup)
+        Dim Hellos = HostLines.Count
+        GetType(Timer).GetMethod("OnTick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.Timer_ClearMemory, {EventArgs.Empty})
+        WaitFor(Function() HostLines.Count > Hellos)
+        Dim Until = Now.AddSeconds(1)
+        WaitFor(Function() Now > Until)
+        Assert.True(IO.File.Exists(Backup))
+        Assert.True(Main.Btn_ShowDueday.Visible)
+        Assert.Equal("訂閱訊號即將到期，剩餘天數 : 3", Main.Btn_ShowDueday.Text)
+    End Sub
+
     <Fact>
     Sub LongStrategyListArrivesWhole()
         Dim Main = SignIn()
