@@ -81,6 +81,26 @@ Public Class OrderTests
         Assert.Equal("康和-demo", F.Cmb_Broker_Acc.Text)
     End Sub
 
+    ' A quote lowered in the broker stand-in's file shows as an open loss at the next 更新庫存.
+    <Fact>
+    Sub EditedQuoteShowsOpenLossOnUpdate()
+        Dim F = OpenMain("統一")
+        Dim Sim = SimBroker.Server("統一")
+        Sim.SetPrice("TMF202703", 17000)
+        Sim.SendOrder(F.Cmb_Broker_Acc.Text, "TMF202703", "B", 2, "MKT", 0, "TWD")
+        Dim FileName = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Broker", "SimBroker.txt")
+        Dim Original = IO.File.ReadAllText(FileName)
+        Try
+            IO.File.WriteAllText(FileName, Original & "報價,TMF202703,16900" & vbLf)
+            IO.File.SetLastWriteTime(FileName, Now.AddMinutes(1))
+            Click(F.Btn_Update_Acc)
+            Assert.Equal("-200", F.Lab_Acc_Profit_NTD.Text)
+        Finally
+            IO.File.WriteAllText(FileName, Original)
+            Sim.SendOrder(F.Cmb_Broker_Acc.Text, "TMF202703", "S", 2, "MKT", 0, "TWD")
+        End Try
+    End Sub
+
     <Fact>
     Sub PartialFillIsPartlyFilled()
         Dim F = OpenMain("永豐")
