@@ -196,6 +196,7 @@ Partial Public Class FenriRen
                     dt_StrategyList.Columns.Add("訂閱Img", Type.GetType("System.Byte[]"))
                     BindingSource_StrategyList.DataSource = dt_StrategyList
                     SetUpdateSubStatus_GPT()
+                    SetStrategySignalChange()
                 Case "訂閱方案"
                     dt_SubSignal = GetAdviserTable(Msg, "訂閱方案")
                     GetSignalDueday()
