@@ -96,6 +96,7 @@ Partial Public Class FenriRen
                 AccDR("庫存") = 0
                 AccDR("均價") = 0
                 dt_Acc_List.Rows.Add(AccDR)
+                Create_Acc_Object(AccDR)
             Next
 
             For Each AccDR As DataRow In dt_Acc_List.Select()

@@ -360,11 +360,13 @@ Partial Public Class FenriRen
     End Sub
 
     ''' <summary>
-    ''' A group's row after its trading state changed: 模擬Img follows 模擬Check and the list is saved.
+    ''' A group's row after its trading state changed: 模擬Img follows 模擬Check, the list is saved and
+    ''' the cards' signals are recomputed.
     ''' </summary>
     Public Sub Update_Signal_Object(DR As DataRow)
         Dim ImageToByTes As New System.Drawing.ImageConverter
         DR("模擬Img") = ImageToByTes.ConvertTo(If(DR("模擬Check"), My.Resources.toggle_line_g, My.Resources.checkbox_blank_line), Type.GetType("System.Byte[]"))
         dt_Group_Signal.WriteXml(Application.StartupPath & "/DB/" & TextXML_Group_Signal)
+        Update_Acc_SignalQty()
     End Sub
 End Class
