@@ -28,7 +28,7 @@ Public Class ModuleTests
         Return BelsaVel.My.Forms.FenriRenModule
     End Function
 
-    Sub CreateModule(M As BelsaVel.FenriRenModule, Name As String)
+    Shared Sub CreateModule(M As BelsaVel.FenriRenModule, Name As String)
         M.TB_Create_ModuleName.Text = Name
         M.ComboBox_Exchange.SelectedItem = "TAIFEX"
         M.ComboBox_Symb.SelectedItem = "MXF"

@@ -158,6 +158,53 @@ Public Class OrderTests
         Assert.Equal({"NQ202612"}, Sim.GetPositions(F.Cmb_Broker_Acc.Text).Select(Function(P) P.Symbol))
     End Sub
 
+    ' S1 bound to a module through 新增策略; the Adviser then changes its signal, first with trading
+    ' off (only the card follows), then on (the difference is bought at the broker's quote).
+    <Fact>
+    Sub ChangedSignalIsTradedOnlyWhileTradingIsOn()
+        Dim F = MainWindowTests.SignIn("統一", "signal")
+        Dim Center = BelsaVel.My.MyProject.Forms.CTActionCenter
+        Dim M = BelsaVel.My.MyProject.Forms.FenriRenModule
+        ModuleTests.CreateModule(M, "訊號模組")
+        Dim Code = M.GetCurrectSymbCode("訊號模組")
+        SimBroker.Server("統一").SetPrice(Code, 17000)
+        WaitFor(Function() F.Btn_Strategy_Connect.Text = "連線")
+        Dim Adviser = Sub(Signal As String)
+                          Host.StandardInput.WriteLine("{""Type"":""策略列表"",""Data"":[{""策略名稱"":""S1"",""交易商品"":""MXF"",""報價"":""17000"",""Max"":""5"",""Qty"":""1"",""槓桿倍數"":""1"",""Ratio"":""1"",""訊號"":""" & Signal & """}]}")
+                          WaitFor(Function() F.GetStrategyList()?.Rows.Find("S1")?("訊號") = Signal)
+                      End Sub
+        Try
+            Host.StandardInput.WriteLine("{""Type"":""訂閱方案"",""Data"":[{""訂閱方案"":""S1"",""到期日"":""2099/01/01""}]}")
+            Adviser("2")
+            Click(F.Btn_Add_Group)
+            Click(Center.FlowLayoutPanel_Add_Signal.Controls("AddSignal_S1"))
+            Click(Center.Btn_Add_Signal_OK)
+            Application.DoEvents()
+            Click(Center.FlowLayoutPanel_Add_Module.Controls("AddMoudle_訊號模組"))
+            Click(Center.Btn_Add_Module_OK)
+            Assert.Equal("2", Card(F, "AccSignalQty", Code).Text)
+            If F.Btn_Start2.Checked Then Click(F.Btn_Start2)
+
+            Assert.Empty(NewOrders(F, Sub() Adviser("1")))
+            Assert.Equal("1", Card(F, "AccSignalQty", Code).Text)
+            Assert.Equal("1", Table(F, "dt_Group_Signal").Rows.Find("S1")("訊號"))
+
+            Click(F.Btn_Start2)
+            Click(Center.Btn_TradSwitch_OK)
+            Dim Order = NewOrders(F, Sub() Adviser("3")).Single()
+            Assert.Equal("成交", Order("狀態"))
+            Assert.Equal("訊號模組", Order("交易模組"))
+            Assert.Equal("3", Order("成交數量"))
+            Assert.Equal("17000", Order("成交價格"))
+            Assert.Equal("3", Card(F, "AccQty", Code).Text)
+        Finally
+            If F.Btn_Start2.Checked Then Click(F.Btn_Start2)
+            F.Del_Signal_Action("S1")
+            M.Cmb_Module.SelectedItem = "訊號模組"
+            M.SetDelModuleProgram()
+        End Try
+    End Sub
+
     <Fact>
     Sub CannotCloseWithoutLiveGroup()
         Dim F = OpenMain("統一")
