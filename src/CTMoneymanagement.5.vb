@@ -197,6 +197,64 @@ Partial Public Class CTMoneymanagement
         End Try
     End Function
 
+    '*************************************************************** 智慧停利 ***************************************************************
+    ''' <summary>
+    ''' 未平損益達目標金額後記錄最高獲利，預估停利 = 最高獲利 × 保本%(UpdateAction)；
+    ''' 獲利回落至預估停利即清倉一次，同智能停損以平倉狀態標記，未平損益為0時解除
+    ''' </summary>
+    Public Sub SumActionWinMoney_TWD(WinMoney As Integer)
+        Try
+            Dim DTR As DataRow = dt_MoneyManagement.Rows.Find("智慧停利TWD")
+            If DTR("開關") = False Then Return
+            If WinMoney = 0 And IsOrderClosing_TWD = True Then '停利訊息為0時給false'
+                IsOrderClosing_TWD = False
+            End If
+            If IsOrderClosing_TWD Then Return
+
+            If WinMoney = 0 Then Return
+            If Not GetRunTime(DTR("起始"), DTR("結束"), True) Then Return
+            If Not FenriRen.GetCanCloseOrder(True) Then Return
+            If HightMoney_twd = 0 And WinMoney < Int(DTR("目標金額")) Then Return '未達目標金額'
+            If WinMoney > HightMoney_twd Then HightMoney_twd = WinMoney
+            DTR("預估") = Math.Round(HightMoney_twd * DTR("保本") * 0.01, 0)
+            UpdateAction("TWD", Format(Int(DTR("預估")), "##,#"))
+            If WinMoney <= Int(DTR("預估")) Then
+                FenriRen.Log_Add("系統", "台幣智慧停利程序，【獲利金額 : " & WinMoney & "、已達預估停利 : " & DTR("預估") & "】" & GetMynotice(DTR("僅清倉")) & "【" & FenriRen.NotificationPaint_Ver.Text & "】", True, True)
+                FenriRen.SetCloseOrder(True, DTR("僅清倉"))
+                HightMoney_twd = 0
+                IsOrderClosing_TWD = True
+            End If
+        Catch ex As Exception
+            FenriRen.Log_Add("異常", "台幣智慧停利程序，" & ex.Message, True, True)
+        End Try
+    End Sub
+    Public Sub SumActionWinMoney_USD(WinMoney As Integer)
+        Try
+            Dim DTR As DataRow = dt_MoneyManagement.Rows.Find("智慧停利USD")
+            If DTR("開關") = False Then Return
+            If WinMoney = 0 And IsOrderClosing_USD = True Then '停利訊息為0時給false'
+                IsOrderClosing_USD = False
+            End If
+            If IsOrderClosing_USD Then Return
+
+            If WinMoney = 0 Then Return
+            If Not GetRunTime(DTR("起始"), DTR("結束"), False) Then Return
+            If Not FenriRen.GetCanCloseOrder(False) Then Return
+            If HightMoney_usd = 0 And WinMoney < Int(DTR("目標金額")) Then Return '未達目標金額'
+            If WinMoney > HightMoney_usd Then HightMoney_usd = WinMoney
+            DTR("預估") = Math.Round(HightMoney_usd * DTR("保本") * 0.01, 0)
+            UpdateAction("USD", GetUnit(Int(DTR("預估"))))
+            If WinMoney <= Int(DTR("預估")) Then
+                FenriRen.Log_Add("系統", "外幣智慧停利程序，【獲利金額 : " & WinMoney & "、已達預估停利 : " & DTR("預估") & "】" & GetMynotice(DTR("僅清倉")) & "【" & FenriRen.NotificationPaint_Ver.Text & "】", True, True)
+                FenriRen.SetCloseOrder(False, DTR("僅清倉"))
+                HightMoney_usd = 0
+                IsOrderClosing_USD = True
+            End If
+        Catch ex As Exception
+            FenriRen.Log_Add("異常", "外幣智慧停利程序，" & ex.Message, True, True)
+        End Try
+    End Sub
+
     ''' <summary>帳戶權益數：主畫面權益總數(台幣 Lab_Acc_Money_NTD、外幣 Lab_Acc_Money_USD)</summary>
     Public Function GetCurrentProfit(Currency As String) As Double
         Return GetNullChange(If(Currency = "TWD", FenriRen.Lab_Acc_Money_NTD.Text, FenriRen.Lab_Acc_Money_USD.Text))

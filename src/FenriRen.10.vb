@@ -1,6 +1,8 @@
 Partial Public Class FenriRen
     Inherits System.Windows.Forms.Form
 
+    Dim APISecondsCount As Integer   '劵商API更新權益頻度計數(秒)'
+
     ''' <summary>
     ''' 設定頁【設定資金管理】：於半透明幕布上開啟資金管理視窗，位置同 CTOpacityScreen_Move
     ''' </summary>
@@ -16,11 +18,32 @@ Partial Public Class FenriRen
     End Sub
 
     ''' <summary>
-    ''' 權益更新後：未平損益交給智能停損檢查(達預估停損即清倉)
+    ''' 權益更新後：未平損益交給智能停損、智慧停利檢查(達預估停損、回落至預估停利即清倉)
     ''' </summary>
     Public Sub SetMoneyManageCheck()
         CTMoneymanagement.SumActionLossMoney_TWD(Val(Lab_Acc_Profit_NTD.Text))
         CTMoneymanagement.SumActionLossMoney_USD(Val(Lab_Acc_Profit_USD.Text))
+        CTMoneymanagement.SumActionWinMoney_TWD(Val(Lab_Acc_Profit_NTD.Text))
+        CTMoneymanagement.SumActionWinMoney_USD(Val(Lab_Acc_Profit_USD.Text))
+    End Sub
+
+    ''' <summary>
+    ''' 主畫面啟動：顯示台幣、外幣的停利金額與預估停損(資金管理設定)
+    ''' </summary>
+    Public Sub SetMoneyManageShow()
+        For Each Currency In {"TWD", "USD"}
+            CTMoneymanagement.SetMainWindowShow(Currency)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 劵商API更新權益頻度：登入後每秒計數，達設定秒數(UcTrackBar_APISeconds)即更新庫存與權益
+    ''' </summary>
+    Private Sub Timer_SaveAccQty_Tick(sender As Object, e As EventArgs) Handles Timer_SaveAccQty.Tick
+        APISecondsCount += 1
+        If Me.Visible = False Or APISecondsCount < UcTrackBar_APISeconds.Value Then Exit Sub
+        APISecondsCount = 0
+        Restart_Acc_Qty()
     End Sub
 
     ''' <summary>

@@ -395,7 +395,8 @@ Partial Class FenriRen
         '
         'Timer_SaveAccQty
         '
-        Me.Timer_SaveAccQty.Interval = 5000
+        Me.Timer_SaveAccQty.Enabled = True
+        Me.Timer_SaveAccQty.Interval = 1000
         '
         'Timer_UpdateStrategy
         '

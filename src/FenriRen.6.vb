@@ -23,6 +23,7 @@ Partial Public Class FenriRen
     Private Sub FenriRen_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         SetScrollBar()
         SetAccListObject()
+        SetMoneyManageShow()
         Restart_Acc_Qty()
         ShownStatus = True
         CreateClientConnect()

@@ -1,16 +1,17 @@
 Imports System.Reflection
 Imports BelsaVel
 Imports System.Drawing
+Imports Broker
 
-' Money management (job 18): signed in, the money window opens from the main window's settings.
+' Money management (job 18): signed in with an account of its own (元大-money: TWD 1,000,000 and
+' USD 50,000 at the broker stand-in), the money window opens from the main window's settings.
 <Collection("Program")>
 Public Class MoneyTests
     Private Main As FenriRen
 
-    Private Function OpenMoney(Equity As String, Optional FromSettings As Boolean = False) As CTMoneymanagement
-        Main = BelsaVel.My.Forms.FenriRen
-        If Not Main.Visible Then Main = MainWindowTests.SignIn()
-        Main.Lab_Acc_Money_NTD.Text = Equity
+    Private Function OpenMoney(Optional FromSettings As Boolean = False, Optional BrokerName As String = "元大") As CTMoneymanagement
+        Main = MainWindowTests.SignIn(BrokerName, "money")
+        Click(Main.Btn_Update_Acc)
         Dim Money = BelsaVel.My.Forms.CTMoneymanagement
         If FromSettings Then Click(Main.Btn_Setup_MoneyManage) Else Money.Show()
         Application.DoEvents()
@@ -23,7 +24,7 @@ Public Class MoneyTests
 
     <Fact>
     Sub SettingsButtonOpensMoneyWindowOverTheOverlay()
-        Dim Money = OpenMoney("500,000", True)
+        Dim Money = OpenMoney(True)
         Assert.True(Money.Visible And Money.TopMost)
         Assert.True(BelsaVel.My.Forms.CTOpacityScreen.Visible)
         Assert.Equal(New Point(Main.Left + Main.pnMenu.Width + 6, Main.Top + Main.pnHeader.Height + 3), Money.Location)
@@ -31,28 +32,28 @@ Public Class MoneyTests
 
     <Fact>
     Sub RatioTargetIsComputedFromEquity()
-        Dim Money = OpenMoney("500,000")
+        Dim Money = OpenMoney()
         Click(Money.Btn_Loss_Ratio_TWD)
         Money.TB_Loss_Target_TWD.Text = "2"
-        Assert.Equal("目標金額 : -10,000", Money.Lab_Loss_TargetMoney_TWD.Text)
-        Assert.Equal("-10,000", Money.TB_Loss_Action_TWD.Text)
+        Assert.Equal("目標金額 : -20,000", Money.Lab_Loss_TargetMoney_TWD.Text)
+        Assert.Equal("-20,000", Money.TB_Loss_Action_TWD.Text)
         Assert.True(Money.Lab_Loss_TargetMoney_TWD.Visible)
-        Assert.Equal(-10000, Money.SumActionLossMoney_TWD())
+        Assert.Equal(-20000, Money.SumActionLossMoney_TWD())
     End Sub
 
     <Fact>
     Sub TakeProfitTargetAndLockedProfitFromEquity()
-        Dim Money = OpenMoney("200,000")
+        Dim Money = OpenMoney()
         Click(Money.Btn_Win_Ratio_TWD)
         Money.TB_Win_Ratio_TWD.Text = "30"
         Money.TB_Win_Target_TWD.Text = "5"
-        Assert.Equal("目標金額 : 10,000", Money.Lab_Win_TargetMoney_TWD.Text)
-        Assert.Equal("3,000", Money.TB_Win_Action_TWD.Text)
+        Assert.Equal("目標金額 : 50,000", Money.Lab_Win_TargetMoney_TWD.Text)
+        Assert.Equal("15,000", Money.TB_Win_Action_TWD.Text)
     End Sub
 
     <Fact>
     Sub BackPageKeepsSettingsUnderDBAndShowsTargetsOnMainWindow()
-        Dim Money = OpenMoney("500,000", True)
+        Dim Money = OpenMoney(True)
         Click(Money.Btn_Loss_Ratio_TWD)
         Money.TB_Loss_Target_TWD.Text = "2"
         If Not Money.Btn_Loss_StartBtn_TWD.Checked Then Click(Money.Btn_Loss_StartBtn_TWD)
@@ -62,7 +63,7 @@ Public Class MoneyTests
         Click(Money.Btn_BackPage)
         Try
             Assert.False(Money.Visible Or BelsaVel.My.Forms.CTOpacityScreen.Visible)
-            Assert.Equal("-10,000", Main.Lab_StopLossMoney_TWD.Text)
+            Assert.Equal("-20,000", Main.Lab_StopLossMoney_TWD.Text)
             Assert.Equal("停用", Main.Lab_StopLossMoney_USD.Text)
             Using Again As New CTMoneymanagement
                 Assert.True(Again.Btn_Loss_Ratio_TWD.Checked And Again.Btn_Loss_StartBtn_TWD.Checked And Again.CheckBox_OnlyLossClose_USD.Checked)
@@ -76,16 +77,16 @@ Public Class MoneyTests
 
     <Fact>
     Sub RatioAbove100IsCutTo100()
-        Dim Money = OpenMoney("500,000")
+        Dim Money = OpenMoney()
         Click(Money.Btn_Loss_Ratio_TWD)
         Money.TB_Loss_Target_TWD.Text = "150"
         Assert.Equal("100", Money.TB_Loss_Target_TWD.Text)
-        Assert.Equal("-500,000", Money.TB_Loss_Action_TWD.Text)
+        Assert.Equal("-1,000,000", Money.TB_Loss_Action_TWD.Text)
     End Sub
 
     <Fact>
     Sub LettersInTargetShowErrorAndHideTargetLabel()
-        Dim Money = OpenMoney("500,000")
+        Dim Money = OpenMoney()
         Click(Money.Btn_Loss_Ratio_TWD)
         Money.TB_Loss_Target_TWD.Text = "2"
         Money.TB_Loss_Target_TWD.Text = "2a"
@@ -98,7 +99,7 @@ Public Class MoneyTests
 
     <Fact>
     Sub HourAbove23SnapsBack()
-        Dim Money = OpenMoney("500,000")
+        Dim Money = OpenMoney()
         Money.TB_Loss_Start_HH_TWD.Text = "30"
         GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Money.TB_Loss_Start_HH_TWD, {New KeyEventArgs(Keys.D0)})
         Assert.Equal("23", Money.TB_Loss_Start_HH_TWD.Text)
@@ -106,7 +107,7 @@ Public Class MoneyTests
 
     <Fact>
     Sub LossAtEstimateClosesMarketOnceUntilZeroLoss()
-        Dim Money = OpenMoney("500,000")
+        Dim Money = OpenMoney()
         Click(Money.Btn_Loss_Money_TWD)
         Money.TB_Loss_Target_TWD.Text = "10000"
         Money.TB_Loss_Start_MM_TWD.Text = "00"
@@ -140,13 +141,50 @@ Public Class MoneyTests
 
     <Fact>
     Sub DailyResetRebasesRatioTargetOnNewEquity()
-        Dim Money = OpenMoney("500,000")
+        Dim Money = OpenMoney()
         Click(Money.Btn_Loss_Ratio_TWD)
         Money.TB_Loss_Target_TWD.Text = "2"
         If Not Money.Btn_Loss_StartBtn_TWD.Checked Then Click(Money.Btn_Loss_StartBtn_TWD)
-        Main.Lab_Acc_Money_NTD.Text = "600,000"
-        Money.SetReSetTWD()
-        Assert.Equal("目標金額 : -12,000", Money.Lab_Loss_TargetMoney_TWD.Text)
-        Assert.Equal("-12,000", Main.Lab_StopLossMoney_TWD.Text)
+        SimBroker.Server("元大").Deposit(Main.Cmb_Broker_Acc.Text, "TWD", 200000)
+        Try
+            Click(Main.Btn_Update_Acc)
+            Money.SetReSetTWD()
+            Assert.Equal("目標金額 : -24,000", Money.Lab_Loss_TargetMoney_TWD.Text)
+            Assert.Equal("-24,000", Main.Lab_StopLossMoney_TWD.Text)
+        Finally
+            SimBroker.Server("元大").Deposit(Main.Cmb_Broker_Acc.Text, "TWD", -200000)
+        End Try
+    End Sub
+
+    <Fact>
+    Sub TakeProfitShowsEstimateThenClosesAtTimedRefreshWhenProfitFallsBack()
+        Dim Money = OpenMoney(False, "凱基")
+        Dim Sim = SimBroker.Server("凱基")
+        Click(Money.Btn_Win_Money_TWD)
+        Money.TB_Win_Ratio_TWD.Text = "50"
+        Money.TB_Win_Target_TWD.Text = "100"
+        Money.CheckBox_OnlyWinClose_TWD.Checked = True
+        If Not Money.Btn_Win_StartBtn_TWD.Checked Then Click(Money.Btn_Win_StartBtn_TWD)
+        Dim Groups As DataTable = Main.BindingSource_Group_Signal.DataSource
+        Dim Group = Groups.NewRow()
+        Group("群組") = "MoneyWinTest" : Group("商品") = "TXF" : Group("模擬Check") = False
+        Groups.Rows.Add(Group)
+        Try
+            Click(Main.Btn_Update_Acc)
+            Sim.SetPrice("TXF202612", 17000)
+            Sim.SendOrder(Main.Cmb_Broker_Acc.Text, "TXF202612", "B", 1, "MKT", 0, "TWD")
+            Sim.SetPrice("TXF202612", 17200)
+            Click(Main.Btn_Update_Acc)
+            Assert.Equal("預估停利 : ", Main.Tag_StopWin_TWD.Text)
+            Assert.Equal("100", Main.Lab_StopWinMoney_TWD.Text)
+            Main.UcTrackBar_APISeconds.Value = 1
+            Sim.SetPrice("TXF202612", 17090)
+            WaitFor(Function() Sim.GetPositions(Main.Cmb_Broker_Acc.Text).Count = 0)
+            Assert.Empty(Sim.GetPositions(Main.Cmb_Broker_Acc.Text))
+        Finally
+            Main.UcTrackBar_APISeconds.Value = 10
+            Click(Money.Btn_Win_StartBtn_TWD)
+            Groups.Rows.Remove(Group)
+        End Try
     End Sub
 End Class
