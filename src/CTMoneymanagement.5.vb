@@ -223,6 +223,9 @@ Partial Public Class CTMoneymanagement
                 FenriRen.SetCloseOrder(True, DTR("僅清倉"))
                 HightMoney_twd = 0
                 IsOrderClosing_TWD = True
+                ' 清倉後不再有預估停利：預估回到目標金額 × 保本%，主畫面改回顯示目標金額
+                DTR("預估") = Math.Round(DTR("目標金額") * DTR("保本") * 0.01, 0)
+                SetMainWindowShow("TWD")
             End If
         Catch ex As Exception
             FenriRen.Log_Add("異常", "台幣智慧停利程序，" & ex.Message, True, True)
@@ -249,6 +252,9 @@ Partial Public Class CTMoneymanagement
                 FenriRen.SetCloseOrder(False, DTR("僅清倉"))
                 HightMoney_usd = 0
                 IsOrderClosing_USD = True
+                ' 清倉後不再有預估停利：預估回到目標金額 × 保本%，主畫面改回顯示目標金額
+                DTR("預估") = Math.Round(DTR("目標金額") * DTR("保本") * 0.01, 0)
+                SetMainWindowShow("USD")
             End If
         Catch ex As Exception
             FenriRen.Log_Add("異常", "外幣智慧停利程序，" & ex.Message, True, True)

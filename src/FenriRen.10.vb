@@ -47,6 +47,13 @@ Partial Public Class FenriRen
     End Sub
 
     ''' <summary>
+    ''' 劵商API更新權益頻度：拉桿旁標籤顯示設定秒數(如 4秒)
+    ''' </summary>
+    Private Sub UcTrackBar_APISeconds_ValueChanged(sender As Object, e As EventArgs) Handles UcTrackBar_APISeconds.ValueChanged
+        Lab_APISeconds.Text = UcTrackBar_APISeconds.Value & "秒"
+    End Sub
+
+    ''' <summary>
     ''' 每日開盤重置資金管理：持有商品所屬市場依新權益重算目標
     ''' </summary>
     Public Sub SetReSetMoneyManage()

@@ -26,7 +26,7 @@ Partial Public Class FenriRen
     End Sub
 
     ''' <summary>
-    ''' 代碼的訊號與庫存不符時，以該代碼非模擬群組的交易模組送出差額委託；交易按鈕未開啟或群組皆為模擬交易則不送
+    ''' 代碼的訊號與庫存不符時，先刪除該代碼委託中單子，再以該代碼非模擬群組的交易模組送出差額委託；交易按鈕未開啟或群組皆為模擬交易則不送
     ''' </summary>
     Public Sub SetSignalOrder(Code As String)
         Dim AccDR As DataRow = GetAccDatatable(Code)
@@ -40,6 +40,7 @@ Partial Public Class FenriRen
             Log_Add("系統", "【交易商品 : " & Code & "】【模擬交易，不送委託單】", True, False)
             Exit Sub
         End If
+        SetCloseCurrentOrderNO("補單", Code)
         SetAddOrderNO(FenriRenModule.GetModule(LiveDR(0)("模組")), False, False, False)
         SetSendBorkerOrder_OP(Code, AccDR("訊號") - AccDR("庫存"), Val(LiveDR(0)("報價").ToString), False)
     End Sub

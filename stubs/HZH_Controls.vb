@@ -51,14 +51,18 @@ Namespace HZH_Controls.Controls
         Public Property MinValue As Single
         Public Property TipsFormat As String
         Public Property ValueColor As Color = Color.FromArgb(255, 77, 59)
+        Public Event ValueChanged As EventHandler
 
         Public Property Value As Single
             Get
                 Return _value
             End Get
             Set(value As Single)
-                _value = CSng(Math.Round(Math.Max(MinValue, Math.Min(MaxValue, value)), Math.Max(0, DcimalDigits)))
+                Dim NewValue = CSng(Math.Round(Math.Max(MinValue, Math.Min(MaxValue, value)), Math.Max(0, DcimalDigits)))
+                If NewValue = _value Then Exit Property
+                _value = NewValue
                 Invalidate()
+                RaiseEvent ValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 

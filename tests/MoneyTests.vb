@@ -181,6 +181,7 @@ Public Class MoneyTests
             Sim.SetPrice("TXF202612", 17090)
             WaitFor(Function() Sim.GetPositions(Main.Cmb_Broker_Acc.Text).Count = 0)
             Assert.Empty(Sim.GetPositions(Main.Cmb_Broker_Acc.Text))
+            Assert.Equal("目標金額 : ", Main.Tag_StopWin_TWD.Text)
         Finally
             Main.UcTrackBar_APISeconds.Value = 10
             Click(Money.Btn_Win_StartBtn_TWD)

@@ -179,7 +179,8 @@ Public Class OrderTests
     End Sub
 
     ' S1 bound to a module through 新增策略; the Adviser then changes its signal, first with trading
-    ' off (only the card follows), then on (the difference is bought at the broker's quote).
+    ' off (only the card follows), then on (the difference is bought at the broker's quote), then
+    ' twice while the quote has no volume (the working order is cancelled before the next one).
     <Fact>
     Sub ChangedSignalIsTradedOnlyWhileTradingIsOn()
         Dim F = MainWindowTests.SignIn("統一", "signal")
@@ -217,6 +218,15 @@ Public Class OrderTests
             Assert.Equal("3", Order("成交數量"))
             Assert.Equal("17000", Order("成交價格"))
             Assert.Equal("3", Card(F, "AccQty", Code).Text)
+
+            ' No volume: the order for 4 stays working and is cancelled when 5 comes, so only the
+            ' new difference fills once volume is back.
+            SimBroker.Server("統一").SetPrice(Code, 17000, 0)
+            Dim Working = NewOrders(F, Sub() Adviser("4")).Single()
+            Adviser("5")
+            SimBroker.Server("統一").SetPrice(Code, 17000)
+            Assert.Equal("刪單", Working("狀態"))
+            Assert.Equal("5", Card(F, "AccQty", Code).Text)
         Finally
             If F.Btn_Start2.Checked Then Click(F.Btn_Start2)
             F.Del_Signal_Action("S1")
