@@ -26,21 +26,22 @@ Partial Public Class FenriRen
     End Sub
 
     ''' <summary>
-    ''' 代碼的訊號與庫存不符時，先刪除該代碼委託中單子，再以該代碼非模擬群組的交易模組送出差額委託；交易按鈕未開啟或群組皆為模擬交易則不送
+    ''' 代碼訊號變動時，先刪除該代碼委託中單子，訊號與庫存不符再以該代碼非模擬群組的交易模組送出差額委託；交易按鈕未開啟或群組皆為模擬交易則不刪不送
     ''' </summary>
     Public Sub SetSignalOrder(Code As String)
         Dim AccDR As DataRow = GetAccDatatable(Code)
-        If AccDR Is Nothing OrElse AccDR("訊號") = AccDR("庫存") Then Exit Sub
+        If AccDR Is Nothing Then Exit Sub
         If Btn_Start2.Checked = False Then
-            Log_Add("系統", "【交易商品 : " & Code & "】【交易按鈕未開啟，不送委託單】", True, False)
+            If AccDR("訊號") <> AccDR("庫存") Then Log_Add("系統", "【交易商品 : " & Code & "】【交易按鈕未開啟，不送委託單】", True, False)
             Exit Sub
         End If
         Dim LiveDR As DataRow() = dt_Group_Signal.Select("代碼='" & Code.Replace("'", "''") & "' AND 模擬Check='False'")
         If LiveDR.Count = 0 Then
-            Log_Add("系統", "【交易商品 : " & Code & "】【模擬交易，不送委託單】", True, False)
+            If AccDR("訊號") <> AccDR("庫存") Then Log_Add("系統", "【交易商品 : " & Code & "】【模擬交易，不送委託單】", True, False)
             Exit Sub
         End If
         SetCloseCurrentOrderNO("補單", Code)
+        If AccDR("訊號") = AccDR("庫存") Then Exit Sub
         SetAddOrderNO(FenriRenModule.GetModule(LiveDR(0)("模組")), False, False, False)
         SetSendBorkerOrder_OP(Code, AccDR("訊號") - AccDR("庫存"), Val(LiveDR(0)("報價").ToString), False)
     End Sub

@@ -180,7 +180,8 @@ Public Class OrderTests
 
     ' S1 bound to a module through 新增策略; the Adviser then changes its signal, first with trading
     ' off (only the card follows), then on (the difference is bought at the broker's quote), then
-    ' twice while the quote has no volume (the working order is cancelled before the next one).
+    ' twice while the quote has no volume (the working order is cancelled before the next one), and
+    ' once more away and back to the holding (the working order is cancelled and nothing is sent).
     <Fact>
     Sub ChangedSignalIsTradedOnlyWhileTradingIsOn()
         Dim F = MainWindowTests.SignIn("統一", "signal")
@@ -224,6 +225,13 @@ Public Class OrderTests
             SimBroker.Server("統一").SetPrice(Code, 17000, 0)
             Dim Working = NewOrders(F, Sub() Adviser("4")).Single()
             Adviser("5")
+            SimBroker.Server("統一").SetPrice(Code, 17000)
+            Assert.Equal("刪單", Working("狀態"))
+            Assert.Equal("5", Card(F, "AccQty", Code).Text)
+
+            SimBroker.Server("統一").SetPrice(Code, 17000, 0)
+            Working = NewOrders(F, Sub() Adviser("6")).Single()
+            Assert.Empty(NewOrders(F, Sub() Adviser("5")))
             SimBroker.Server("統一").SetPrice(Code, 17000)
             Assert.Equal("刪單", Working("狀態"))
             Assert.Equal("5", Card(F, "AccQty", Code).Text)
