@@ -260,7 +260,7 @@ Partial Public Class CTActionCenter
                 ' Blank lines are dropped, and the others are joined with "|", so "a" and "b" give
                 ' "a|b".
                 If TB_ProblemMsg.Lines(i) = "" Then Continue For
-                ProBlemMsg &= If(i > 0, "|", "") & TB_ProblemMsg.Lines(i)
+                ProBlemMsg &= If(ProBlemMsg <> "", "|", "") & TB_ProblemMsg.Lines(i)
             Next
         Catch ex As Exception
             ' On failure, the text gathered so far is still returned.
