@@ -75,6 +75,12 @@ Partial Public Class CTActionCenter
         Btn_Add_Signal_SelectAll.Checked = False
         If dt_GroupSignal IsNot Nothing Then
             dt_GroupSignal.Clear()
+            For i As Integer = FlowLayoutPanel_Add_Signal.Controls.Count - 1 To 0 Step -1
+                Dim oldCtrl As Control = FlowLayoutPanel_Add_Signal.Controls(i)
+                Dim oldFont As Font = oldCtrl.Font
+                oldCtrl.Dispose()
+                If oldFont IsNot FlowLayoutPanel_Add_Signal.Font Then oldFont.Dispose()
+            Next
             FlowLayoutPanel_Add_Signal.Controls.Clear()
         End If
     End Sub
@@ -147,9 +153,8 @@ Partial Public Class CTActionCenter
     Public Sub SetAddSignalClick(sender As Object, e As EventArgs)
         Try
             Dim btn_Name As Guna.UI2.WinForms.Guna2Button = sender
-            ' The group name is taken as the text between the first and second underscore of the
-            ' button name, so this lookup only matches group names that contain no underscore.
-            Dim DR As DataRow = dt_GroupSignal.Rows.Find(btn_Name.Name.Split("_")(1))
+            ' The group name is taken as the text after the "AddSignal_" prefix of the button name.
+            Dim DR As DataRow = dt_GroupSignal.Rows.Find(btn_Name.Name.Substring("AddSignal_".Length))
             If DR Is Nothing Then Exit Sub
             ' A used group's button cannot be unchecked; a click on it is forced back to checked.
             If DR("已使用") Then btn_Name.Checked = True
@@ -427,13 +432,8 @@ Partial Public Class CTActionCenter
     Public Sub SetSearchModuleFun()
         Try
             Dim DR() As DataRow = dt_Module.Select("模組名稱 like'%" & EscapeFilterValue(TB_SerachSymb.Text) & "%'")
-            ' The buttons are redrawn only when the number of matches changes; the last count is
-            ' kept in SearchShowQty.
-            If SearchShowQty <> DR.Count Then
-                SearchShowQty = DR.Count
-            Else
-                Exit Sub
-            End If
+            ' The buttons are redrawn on every search; the last count is kept in SearchShowQty.
+            SearchShowQty = DR.Count
             ' Every module button is hidden first, and then only the matching ones are shown
             ' again.
             SetResetModuleFun(False)

@@ -90,6 +90,14 @@ Public Class SignalTests
             Assert.True(Button(Center.FlowLayoutPanel_Add_Signal, "AddSignal_B").Checked)
             Assert.Equal("選取 : 1", Center.Lab_SelectCount.Text)
             Assert.Equal("已使用 : 1", Center.Lab_UsedCount.Text)
+
+            ' A plan whose name holds "_", as the Adviser sends it, is picked like any other.
+            CloseAll()
+            Host.StandardInput.WriteLine("{""Type"":""訂閱方案"",""Data"":[{""訂閱方案"":""夜盤_A"",""到期日"":""2099/01/01""}]}")
+            WaitFor(Function() Field(Main, "dt_SubSignal").Select("訂閱方案='夜盤_A'").Length = 1)
+            Click(Main.Btn_Add_Group)
+            Click(Button(Center.FlowLayoutPanel_Add_Signal, "AddSignal_夜盤_A"))
+            Assert.Equal("選取 : 1", Center.Lab_SelectCount.Text)
         Finally
             CloseAll()
         End Try
@@ -158,6 +166,13 @@ Public Class SignalTests
             Center.TB_SerachSymb.Text = ""
             KeyUp.Invoke(Center.TB_SerachSymb, {New KeyEventArgs(Keys.Back)})
             Assert.Equal({"MTX_多", "MTX_空", "TX_1"}, Shown())
+            ' Another search with as many matches shows the new ones.
+            Center.TB_SerachSymb.Text = "1"
+            KeyUp.Invoke(Center.TB_SerachSymb, {New KeyEventArgs(Keys.D1)})
+            Assert.Equal({"TX_1"}, Shown())
+            Center.TB_SerachSymb.Text = "空"
+            KeyUp.Invoke(Center.TB_SerachSymb, {New KeyEventArgs(Keys.Back)})
+            Assert.Equal({"MTX_空"}, Shown())
         Finally
             CloseAll()
         End Try
