@@ -33,6 +33,19 @@ Partial Public Class CTActionCenter
         ' Resets the choice so GetSelectModuleStatus reports nothing chosen until a new button is
         ' clicked.
         SelectModule = ""
+        For i As Integer = FlowLayoutPanel_Add_Module.Controls.Count - 1 To 0 Step -1
+            Dim oldControl As Control = FlowLayoutPanel_Add_Module.Controls(i)
+            Dim oldButton As Guna.UI2.WinForms.Guna2Button = TryCast(oldControl, Guna.UI2.WinForms.Guna2Button)
+            Dim oldImage As Image = Nothing
+            Dim oldCheckedImage As Image = Nothing
+            If oldButton IsNot Nothing Then
+                oldImage = oldButton.Image
+                oldCheckedImage = oldButton.CheckedState.Image
+            End If
+            oldControl.Dispose()
+            If oldImage IsNot Nothing Then oldImage.Dispose()
+            If oldCheckedImage IsNot Nothing Then oldCheckedImage.Dispose()
+        Next
         FlowLayoutPanel_Add_Module.Controls.Clear()           ' 設置子控制項
     End Sub
     Public Sub SetAddModuleClick(sender As Object, e As EventArgs)
