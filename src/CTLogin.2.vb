@@ -169,6 +169,7 @@ Partial Public Class CTLogin
                 If My.Computer.FileSystem.FileExists(Dir & "com.ddsc.nets.client.dll") = True Then Kill(Dir & "com.ddsc.nets.client.dll")
                 If My.Computer.FileSystem.FileExists(Dir & "com.ddsc.tool.dll") = True Then Kill(Dir & "com.ddsc.tool.dll")
                 If My.Computer.FileSystem.FileExists(Dir & "HNTradeAPI.dll") = True Then Kill(Dir & "HNTradeAPI.dll")
+                If My.Computer.FileSystem.FileExists(Dir & "HNSecuritiesATLx64.dll") = True Then Kill(Dir & "HNSecuritiesATLx64.dll")
                 If My.Computer.FileSystem.FileExists(Dir & "SecuCompx64.dll") = True Then Kill(Dir & "SecuCompx64.dll")
             Case "永豐"
                 Title = Application.StartupPath & "\API\SinoPac\"
