@@ -35,8 +35,8 @@ Partial Public Class CTMoneymanagement
                         Tb.Text = 23
                     End If
                 Case "MM"
-                    If Tb.Text > 60 Then
-                        Tb.Text = 60
+                    If Tb.Text > 59 Then
+                        Tb.Text = 59
                     End If
             End Select
 
@@ -71,7 +71,7 @@ Partial Public Class CTMoneymanagement
         Dim Value2 As Decimal = If(value = "", 0, value)
         ' A value with one dot keeps its decimals; otherwise thousands are grouped, e.g. "1234567"
         ' becomes "1,234,567".
-        Dim Value3 As String = If(value.Split(".").Count = 2, Value2, Value2.ToString("##,#"))
+        Dim Value3 As String = If(value.Split(".").Count = 2, Value2, Value2.ToString("#,0"))
         Return Value3
     End Function
     Public Function GetNullChange(ByVal value As String) As Double

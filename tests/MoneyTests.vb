@@ -98,11 +98,15 @@ Public Class MoneyTests
     End Sub
 
     <Fact>
-    Sub HourAbove23SnapsBack()
+    Sub HourAbove23AndMinuteAbove59SnapBack()
         Dim Money = OpenMoney()
+        Dim KeyUp = GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance)
         Money.TB_Loss_Start_HH_TWD.Text = "30"
-        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Money.TB_Loss_Start_HH_TWD, {New KeyEventArgs(Keys.D0)})
+        KeyUp.Invoke(Money.TB_Loss_Start_HH_TWD, {New KeyEventArgs(Keys.D0)})
         Assert.Equal("23", Money.TB_Loss_Start_HH_TWD.Text)
+        Money.TB_Loss_Start_MM_TWD.Text = "60"
+        KeyUp.Invoke(Money.TB_Loss_Start_MM_TWD, {New KeyEventArgs(Keys.D0)})
+        Assert.Equal("59", Money.TB_Loss_Start_MM_TWD.Text)
     End Sub
 
     <Fact>
