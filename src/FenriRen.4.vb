@@ -196,7 +196,7 @@ Partial Public Class FenriRen
             SetAddOrderNO_byOtherStation(OrderNO, Price, Qty, OK_Price, OK_Qty)
 
             '取得建置中委託單
-            Dim DRUpdate As DataRow = Me.dt_OrderNo.Select("狀態='建置'").LastOrDefault()
+            Dim DRUpdate As DataRow = Me.dt_OrderNo.Select("狀態='建置'").FirstOrDefault()
 
             If DRUpdate Is Nothing Then Exit Sub
 
