@@ -134,7 +134,7 @@ Partial Public Class FenriRen
     ''' <param name="DifOrderQty"></param>
     ''' <param name="Exchange"></param>
     Public Sub SetSendBorkerOrder_CloseOrder(OrderNoModule As DataRow, DifOrderQty As Short, Exchange As String)
-        ' Every exception here is swallowed, so a failed cancel gives the caller no signal.
+        ' Every exception here is caught and logged, so a failed cancel is reported in the log.
         Try
             Select Case CircleBtn_Broker.Text
                 Case "元大"
@@ -166,7 +166,7 @@ Partial Public Class FenriRen
             OrderNoModule("狀態Img") = ImgTemp.ConvertTo(My.Resources.刪單, Type.GetType("System.Byte[]"))
 
         Catch ex As Exception
-
+            Log_Add("異常", "【" & CircleBtn_Broker.Text & "API】刪單失敗:" & ex.Message, True, False)
         End Try
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public Class FenriRen
         If CTLogin.Visible Then Exit Sub
         ' Status changes are logged only while OnceSignal is True.
         If OnceSignal Then
-            If sStatus Then Log_Add("異常", "【" & CircleBtn_Broker.Text & "API】" & If(sStatus, "API恢復連線", "API連線失敗!"), True, False)
+            Log_Add("異常", "【" & CircleBtn_Broker.Text & "API】" & If(sStatus, "API恢復連線", "API連線失敗!"), True, False)
         End If
     End Sub
 
