@@ -650,7 +650,7 @@ Partial Public Class FenriRen
     ''' targets a different name. MoveFile fails when the destination file already exists; it does
     ''' not overwrite it.
     ''' </summary>
-    Public Declare Function MoveFile Lib "kernel32" Alias "MoveFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String) As Long
+    Public Declare Function MoveFile Lib "kernel32" Alias "MoveFileA" (ByVal lpExistingFileName As String, ByVal lpNewFileName As String) As Integer
 
     ''' <summary>
     ''' Passing -1 for both sizes asks Windows to trim the process working set. This only pages
@@ -658,7 +658,7 @@ Partial Public Class FenriRen
     ''' they are touched.
     ''' </summary>
     <DllImport("kernel32.dll", EntryPoint:="SetProcessWorkingSetSize")>
-    Public Shared Function SetProcessWorkingSetSize(ByVal process As IntPtr, ByVal minSize As Integer, ByVal maxSize As Integer) As Integer
+    Public Shared Function SetProcessWorkingSetSize(ByVal process As IntPtr, ByVal minSize As IntPtr, ByVal maxSize As IntPtr) As Integer
     End Function
 
 End Class
