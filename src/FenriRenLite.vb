@@ -121,7 +121,8 @@ Partial Class FenriRen
                 dt_UserConfig.Rows(0).Item(item) = value
             End If
             dt_UserConfig.WriteXml(Application.StartupPath & "/DB/" & TextXML_UserConfig)
-        Catch
+        Catch ex As Exception
+            Log_Add("異常", "儲存系統配置，(" & item & ")" & ex.Message, True, True)
         End Try
     End Sub
 
@@ -240,8 +241,9 @@ Partial Class FenriRen
             If My.Computer.FileSystem.FileExists(sPath) = True Then Exit Sub
             Dim strURL As String = "https://downloads.example/files/" & sFileName
             Dim strSave As String = sPath
-            Dim request As New System.Net.WebClient
-            request.DownloadFile(strURL, strSave)
+            Using request As New System.Net.WebClient
+                request.DownloadFile(strURL, strSave)
+            End Using
         Catch ex As Exception
             Log_Add("異常", "取得物件事件1，" & ex.Message, True, True)
         End Try
@@ -253,8 +255,9 @@ Partial Class FenriRen
             If GetExeDate(sPath, sFileName) = False Then Exit Sub
             Dim strURL As String = "https://downloads.example/files/" & sFileName
             Dim strSave As String = sPath
-            Dim request As New System.Net.WebClient
-            request.DownloadFile(strURL, strSave)
+            Using request As New System.Net.WebClient
+                request.DownloadFile(strURL, strSave)
+            End Using
         Catch ex As Exception
             Log_Add("異常", "取得物件事件2，(" & sFileName & ")" & ex.Message, True, True)
         End Try
@@ -264,8 +267,9 @@ Partial Class FenriRen
         Try
             Dim strURL As String = "https://downloads.example/files/" & sFileName
             Dim strSave As String = sPath
-            Dim request As New System.Net.WebClient
-            request.DownloadFile(strURL, strSave)
+            Using request As New System.Net.WebClient
+                request.DownloadFile(strURL, strSave)
+            End Using
         Catch ex As Exception
             Log_Add("異常", "取得物件事件3，" & ex.Message, True, True)
         End Try
@@ -277,8 +281,9 @@ Partial Class FenriRen
             If GetExeDate(sPath, sFileName) = False Then Exit Sub
             Dim strURL As String = "https://downloads.example/files/" & sFileName
             Dim strSave As String = sPath
-            Dim request As New System.Net.WebClient
-            request.DownloadFile(strURL, strSave)
+            Using request As New System.Net.WebClient
+                request.DownloadFile(strURL, strSave)
+            End Using
         Catch ex As Exception
             Log_Add("異常", "取得物件事件4，(" & sFileName & ")" & ex.Message, True, True)
         End Try
@@ -289,8 +294,9 @@ Partial Class FenriRen
             If GetExeDate(sPath, sFileName) = False Then Exit Sub
             Dim strURL As String = "https://downloads.example/files/" & sFileName
             Dim strSave As String = If(sPath.Split("_"c).Count > 1, sPath.Split("_"c)(0) & ".dll", sPath)
-            Dim request As New System.Net.WebClient
-            request.DownloadFile(strURL, strSave)
+            Using request As New System.Net.WebClient
+                request.DownloadFile(strURL, strSave)
+            End Using
         Catch ex As Exception
             Log_Add("異常", "取得物件事件5，(" & sFileName & ")" & ex.Message, True, True)
         End Try
@@ -304,10 +310,10 @@ Partial Class FenriRen
                 Return My.Computer.FileSystem.GetFileInfo(sPath).LastWriteTime < CDate("2023/12/10")
             Case "interop.concordscapiatllib.dll"
                 Return My.Computer.FileSystem.GetFileInfo(sPath).LastWriteTime < CDate("2023/12/10")
-            Case "fenrirenadviserupdate.exe"
+            Case "fenrirenadviserupdate.exe", "fenrirenloteproupdate.exe"
                 Return My.Computer.FileSystem.GetFileInfo(sPath).LastWriteTime < CDate("2022/06/10")
             Case "com.ddsc.bi_huanan.dll", "com.ddsc.core.dll", "com.ddsc.nets.client.dll", "com.ddsc.tool.dll", "hntradeapi.dll", "secucompx64.dll", "newtonsoft.json.dll"
-                Return My.Computer.FileSystem.GetFileInfo(If(xName = "com.ddsc.bi_huanan.dll", "com.ddsc.bi.dll", sPath)).LastWriteTime < CDate("2021/3/1")
+                Return My.Computer.FileSystem.GetFileInfo(sPath).LastWriteTime < CDate("2021/3/1")
             Case "com.ddsc.bi.dll", "icsharpcode.sharpziplib.dll", "pfcf.tool.dll", "pfcf.trade.dll", "pfcfapi.dll", "rabbitmq.client.dll", "squotaapi.dll", "interop.fscapiatllib.dll", "cgcapidll64.dll"
                 Return True
             Case "guna.ui2.dll"
