@@ -16,7 +16,7 @@ Partial Public Class CTMoneymanagement
     'NOTE: 以下為 Windows Form 設計工具所需的程序
     '可以使用 Windows Form 設計工具進行修改。
     '請不要使用程式碼編輯器進行修改。
-    'Sub New (CTMoneymanagement.5.vb) calls InitializeComponent, then builds the settings table.
+    'Sub New (CTMoneymanagement.Settings.vb) calls InitializeComponent, then builds the settings table.
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
