@@ -432,8 +432,6 @@ Partial Public Class CTActionCenter
     Public Sub SetSearchModuleFun()
         Try
             Dim DR() As DataRow = dt_Module.Select("模組名稱 like'%" & EscapeFilterValue(TB_SerachSymb.Text) & "%'")
-            ' The buttons are redrawn on every search; the last count is kept in SearchShowQty.
-            SearchShowQty = DR.Count
             ' Every module button is hidden first, and then only the matching ones are shown
             ' again.
             SetResetModuleFun(False)

@@ -24,8 +24,6 @@ Partial Public Class CTActionCenter
     Dim SubSignalName As String = ""
     Dim SubSignalSymbName As String = ""
 
-    Dim SearchShowQty As Int16 = 0
-
 #Region "移动窗体"
 
     Dim MoveStatus As Boolean = False
